@@ -416,15 +416,4 @@ Partial Public Class 스크립_메인_폼
 
     End Sub
 
-    Private Sub Panel2_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.Resize
-
-    End Sub
-
-    Private Sub Button2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-
-    End Sub
-
-    Private Sub Button1_Click_15(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-
-    End Sub
 End Class

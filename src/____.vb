@@ -45,7 +45,7 @@ Module 기본모듈
 
     Private 레지키 As Microsoft.Win32.RegistryKey
 
-    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
+    Private Sleep As Action(Of Integer) = AddressOf Threading.Thread.Sleep
 
     Sub Delay2_밀리초(ByVal Num As Single)
         Dim day1 As Date = Now

@@ -95,7 +95,7 @@ Public Class 속성_멀티스샷_폼
         Try
             Dim 그룹명 As String
             그룹명 = 멀티배열_메인_그룹명_라벨.Text
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             ' Group XYXY stores right and bottom in the Width and Height fields, so they are
             ' turned back into a size. For example, XYXY (10, 20, 110, 70) gives Rectangle (10,
@@ -120,7 +120,7 @@ Public Class 속성_멀티스샷_폼
             그룹명 = 멀티배열_세컨_그룹명_라벨.Text
             ' "_이용안함_" marks the group as not used, so no lookup is made.
             If 그룹명 = "_이용안함_" Then Exit Sub
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             C_스크립_프리뷰_폼.마우스클릭좌표 = New Rectangle(선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Y,
                                                 선택스크립_그룹.XYXY.Width - 선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Height - 선택스크립_그룹.XYXY.Y)
@@ -138,7 +138,7 @@ Public Class 속성_멀티스샷_폼
             Dim 그룹명 As String
             그룹명 = 멀티배열_대화창_그룹명_라벨.Text
             If 그룹명 = "_이용안함_" Then Exit Sub
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             C_스크립_프리뷰_폼.미리보기_창.Refresh()
             ' Index 1 selects the first image of the popup group. A group with no images throws
@@ -157,7 +157,7 @@ Public Class 속성_멀티스샷_폼
         C_스크립_프리뷰_폼.최근_활성창 = 13
         Try
 
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             ' XYWH is already stored as a size, so it needs no conversion.
             C_스크립_프리뷰_폼.마우스클릭좌표 = 선택스크립_그룹.XYWH
@@ -175,7 +175,7 @@ Public Class 속성_멀티스샷_폼
         C_스크립_프리뷰_폼.최근_활성창 = 14
         Try
 
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             C_스크립_프리뷰_폼.마우스클릭좌표 = New Rectangle(선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Y,
                                             선택스크립_그룹.XYXY.Width - 선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Height - 선택스크립_그룹.XYXY.Y)
@@ -195,7 +195,7 @@ Public Class 속성_멀티스샷_폼
         C_스크립_프리뷰_폼.최근_활성창 = 15
         Try
 
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             C_스크립_프리뷰_폼.마우스클릭좌표 = New Rectangle(선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Y,
                                             선택스크립_그룹.XYXY.Width - 선택스크립_그룹.XYXY.X, 선택스크립_그룹.XYXY.Height - 선택스크립_그룹.XYXY.Y)
@@ -253,7 +253,7 @@ Public Class 속성_멀티스샷_폼
             If C_스크립_프리뷰_폼.마우스클릭좌표.X > 3 And C_스크립_프리뷰_폼.마우스클릭좌표.Y > 3 And C_스크립_프리뷰_폼.마우스클릭좌표.Width > 1 And C_스크립_프리뷰_폼.마우스클릭좌표.Height > 1 Then
                 Dim 그룹명 As String
                 그룹명 = 멀티배열_메인_그룹명_라벨.Text
-                선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+                선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
                 선택스크립_그룹.XYXY = New Rectangle(C_스크립_프리뷰_폼.마우스클릭좌표.X, C_스크립_프리뷰_폼.마우스클릭좌표.Y,
                                         C_스크립_프리뷰_폼.마우스클릭좌표.X + C_스크립_프리뷰_폼.마우스클릭좌표.Width,
                                         C_스크립_프리뷰_폼.마우스클릭좌표.Y + C_스크립_프리뷰_폼.마우스클릭좌표.Height)
@@ -284,7 +284,7 @@ Public Class 속성_멀티스샷_폼
                 Dim 그룹명 As String
                 그룹명 = 멀티배열_세컨_그룹명_라벨.Text
                 If 그룹명 = "_이용안함_" Then Exit Sub
-                선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+                선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
                 선택스크립_그룹.XYXY = New Rectangle(C_스크립_프리뷰_폼.마우스클릭좌표.X, C_스크립_프리뷰_폼.마우스클릭좌표.Y,
                                         C_스크립_프리뷰_폼.마우스클릭좌표.X + C_스크립_프리뷰_폼.마우스클릭좌표.Width,
                                         C_스크립_프리뷰_폼.마우스클릭좌표.Y + C_스크립_프리뷰_폼.마우스클릭좌표.Height)
@@ -309,7 +309,7 @@ Public Class 속성_멀티스샷_폼
             If C_스크립_프리뷰_폼.마우스클릭좌표.X > 3 And C_스크립_프리뷰_폼.마우스클릭좌표.Y > 3 And C_스크립_프리뷰_폼.마우스클릭좌표.Width > 1 And C_스크립_프리뷰_폼.마우스클릭좌표.Height > 1 Then
                 Dim 그룹명 As String
                 그룹명 = 멀티배열_대화창_그룹명_라벨.Text
-                선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+                선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
                 선택스크립_그룹.XYWH = C_스크립_프리뷰_폼.마우스클릭좌표
                 ' This runs before 클릭비트맵 is read, so the clone comes from its result. Clone gives
@@ -337,7 +337,7 @@ Public Class 속성_멀티스샷_폼
         Try
             Dim 그룹명 As String
             그룹명 = 멀티배열_대화창_그룹명_라벨.Text
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             선택스크립_그룹.XYXY = New Rectangle(C_스크립_프리뷰_폼.마우스클릭좌표.X, C_스크립_프리뷰_폼.마우스클릭좌표.Y,
                                             C_스크립_프리뷰_폼.마우스클릭좌표.X + C_스크립_프리뷰_폼.마우스클릭좌표.Width,
@@ -361,7 +361,7 @@ Public Class 속성_멀티스샷_폼
         Try
             Dim 그룹명 As String
             그룹명 = 멀티배열_대화창_그룹명_라벨.Text
-            선택스크립_그룹 = CType(이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
+            선택스크립_그룹 = CType(C_스크립.이미지변수.Nodes(그룹명), 트리뷰_모듈.L_TREENode)
 
             선택스크립_그룹.XYXY = New Rectangle(C_스크립_프리뷰_폼.마우스클릭좌표.X, C_스크립_프리뷰_폼.마우스클릭좌표.Y,
                                             C_스크립_프리뷰_폼.마우스클릭좌표.X + C_스크립_프리뷰_폼.마우스클릭좌표.Width,

@@ -120,9 +120,9 @@ Partial Public Class 스크립_이미지박스_폼
         ' The preview is scaled to the panel width and keeps its aspect ratio. For example,
         ' 200x100 with a 100-wide panel gives 100x50.
         If 비트맵.Width >= 비트맵.Height Then
-            임시비트맵 = New Bitmap(S_배열_이미지_프리뷰이펙트_패널.Width, 비트맵.Height / 비트맵.Width * S_배열_이미지_프리뷰이펙트_패널.Width)
+            임시비트맵 = New Bitmap(S_배열_이미지_프리뷰이펙트_패널.Width, CInt(비트맵.Height / 비트맵.Width * S_배열_이미지_프리뷰이펙트_패널.Width))
         Else
-            임시비트맵 = New Bitmap(비트맵.Width / 비트맵.Height * S_배열_이미지_프리뷰이펙트_패널.Width, S_배열_이미지_프리뷰이펙트_패널.Height)
+            임시비트맵 = New Bitmap(CInt(비트맵.Width / 비트맵.Height * S_배열_이미지_프리뷰이펙트_패널.Width), S_배열_이미지_프리뷰이펙트_패널.Height)
         End If
         Dim 변환그래프 As Graphics = Graphics.FromImage(임시비트맵)
         With 변환그래프
