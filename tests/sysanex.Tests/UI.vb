@@ -2,10 +2,13 @@
 
 ''' <summary>
 ''' Runs test code on one UI thread with a message loop, as the program runs its forms: the
-''' module-level forms and My.Forms belong to the thread that first touches them.
+''' module-level forms and My.Forms belong to the thread that first touches them. Modal boxes that
+''' the code opens are answered from a queue (대답) and their texts kept (메시지들).
 ''' </summary>
 Public Module UI
     Private 마샬 As Control
+    Private ReadOnly 답들 As New Queue(Of Object)
+    Public ReadOnly 메시지들 As New List(Of String)
 
     Public Sub 실행(ByVal 작업 As Action)
         If 마샬 Is Nothing Then 시작()
@@ -31,12 +34,46 @@ Public Module UI
         Return 폼
     End Function
 
+    ''' <summary>
+    ''' Answers the next modal boxes in order: a DialogResult answers a message box, a String is the
+    ''' path a file dialog takes. A box with no answer waiting is closed with Cancel.
+    ''' </summary>
+    Public Sub 대답(ParamArray 답() As Object)
+        SyncLock 답들
+            For Each 하나 In 답
+                답들.Enqueue(하나)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub 상자_답하기()
+        For Each 폼 In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not 폼.Modal OrElse 폼.IsDisposed Then Continue For
+            Dim 답 As Object = DialogResult.Cancel
+            SyncLock 답들
+                If 답들.Count > 0 Then 답 = 답들.Dequeue()
+            End SyncLock
+            If 폼.GetType().Name = "MessageBoxForm" Then
+                메시지들.Add(CStr(폼.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(폼)))
+            End If
+            If TypeOf 답 Is String Then
+                폼.Controls.OfType(Of ComboBox)().First(Function(칸) 칸.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(답)
+                CType(폼.AcceptButton, Button).PerformClick()
+            Else
+                폼.DialogResult = CType(답, DialogResult)
+            End If
+        Next
+    End Sub
+
     Private Sub 시작()
         Dim 준비 As New Threading.ManualResetEvent(False)
         Dim 스레드 As New Threading.Thread(Sub()
                                             마샬 = New Control()
                                             마샬.CreateControl()
                                             Dim 핸들 = 마샬.Handle
+                                            Dim 타이머 As New Timer With {.Interval = 200}
+                                            AddHandler 타이머.Tick, Sub() 상자_답하기()
+                                            타이머.Start()
                                             준비.Set()
                                             Application.Run()
                                         End Sub)
