@@ -19,7 +19,7 @@ Module ADB_모듈
         Public C_재부팅중 As Integer = 0 ' 0=아님 1 = 재부팅중
         Public C_앱실행중 As Integer = 0 ' 0=아님 
 
-        Public ADB경로 As String = "adb\"
+        Public ADB경로 As String = "adb/"
         Public ADB파일 As String = "adb"
         ''' <summary>
         ''' Filled by COM_EMUL_NO. Every /dev/input/event&lt;n&gt; path built below uses it, so it
@@ -412,6 +412,7 @@ Module ADB_모듈
 
                 If 단방향 = 0 Then
                     버퍼 = Pprocess.StandardOutput.ReadToEnd   ' 출력된 문자열 전체를 읽기
+                    Pprocess.WaitForExit(딜레이)
                 Else
                     ' Without redirection the timer stays off, and WaitForExit(딜레이) alone bounds
                     ' the run.
@@ -508,6 +509,7 @@ Module ADB_모듈
 
                 If 단방향 = 0 Then
                     버퍼 = Rprocess.StandardOutput.ReadToEnd   ' 출력된 문자열 전체를 읽기
+                    Rprocess.WaitForExit(딜레이)
                 Else
                     Rprocess.WaitForExit(딜레이)
                 End If
@@ -601,6 +603,7 @@ Module ADB_모듈
             버퍼 = "0"
             If 구분 = 0 Then
                 버퍼 = Qprocess.StandardOutput.ReadToEnd   ' 출력된 문자열 전체를 읽기
+                Qprocess.WaitForExit(딜레이)
             Else
                 Qprocess.WaitForExit(딜레이)
 
@@ -891,7 +894,7 @@ Module ADB_모듈
 
                 End Try
             Next
-            ADB경로 = "adb\"
+            ADB경로 = "adb/"
         End Sub
 #End Region
 #Region "COM 명령"
@@ -1994,7 +1997,7 @@ Module ADB_모듈
             Dim 드레그소숫점 As Integer = 20
             ' 구분번호 is part of the file name, so callers with different numbers write different
             ' files. COM_DOUBLE_TAP and COM_TAP2 write the same DRG.TXT name.
-            Dim 스크립트파일이름 As String = "Set\" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
+            Dim 스크립트파일이름 As String = "SET/" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
             Dim 버튼터치시간 As Integer
             버튼터치시간 = 클릭시간리스트(구분) * 50
 
@@ -2174,7 +2177,7 @@ Module ADB_모듈
                     End If
                 End If
 
-                파일이름 = "Set\" & C_스크립.게임이니셜 & 구분번호 & "CLK.TXT"
+                파일이름 = "SET/" & C_스크립.게임이니셜 & 구분번호 & "CLK.TXT"
 
                 If 구분 = 1 Then
                     터치시간 = 200
@@ -2231,7 +2234,7 @@ Module ADB_모듈
         Public Function COM_DOUBLE_TAP(ByVal 좌표 As System.Drawing.Rectangle, ByVal 구분 As Integer, Optional 구분번호 As String = "") As Boolean
             Dim 명령문 As String
             Dim 터치시간 As String
-            Dim 스크립트파일이름 As String = "Set\" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
+            Dim 스크립트파일이름 As String = "SET/" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
 
             If 스크립_클래스_모듈.클릭시간리스트(구분) > 0.5 Then
                 터치시간 = "100"
@@ -2350,7 +2353,7 @@ Module ADB_모듈
                         Return True
                     End If
                 Else
-                    파일이름 = "Set\" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
+                    파일이름 = "SET/" & C_스크립.게임이니셜 & 구분번호 & "DRG.TXT"
 
                     If 구분 = 1 Then
                         터치시간 = 200

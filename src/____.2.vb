@@ -445,6 +445,10 @@ Public Class 접속_폼
             Me.Height = 315
             Me.콘솔창_텍스트박스.Visible = True
             Me.콘솔창_명령문_텍스트박스.Visible = True
+            ' Mono moves hidden children by the collapse of Load only when they are shown again,
+            ' from stale bounds; this puts them back where Load put them.
+            Me.콘솔창_텍스트박스.Height = 113
+            Me.콘솔창_명령문_텍스트박스.Top = 233
             Me.콘솔창_명령문_텍스트박스.Focus()
         End If
     End Sub

@@ -65,8 +65,8 @@ Public Class 스크립_미니뷰_폼
 
         Try
             ' The raw screen data is taken from the device before the region is cut into an image.
-            C_ADB.COM_RAW("SET\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 임시렉트, "")
-            클릭비트맵 = C_ADB.RAW2IMG("SET\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 임시렉트, 마우스클릭좌표)
+            C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 임시렉트, "")
+            클릭비트맵 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 임시렉트, 마우스클릭좌표)
         Catch ex As Exception
 
         End Try
@@ -118,9 +118,9 @@ Public Class 스크립_미니뷰_폼
             Case 1
                 ' The first argument is 1 for the live screen and 0 for the still screen. Code 11
                 ' captures nothing.
-                C_ADB.COM_SCREEN(1, "SET\" & C_창이름 & "_SCR.RAW", "3") '라이브 화면
+                C_ADB.COM_SCREEN(1, "SET/" & C_창이름 & "_SCR.RAW", "3") '라이브 화면
             Case 2
-                C_ADB.COM_SCREEN(0, "SET\" & C_창이름 & "_SCR.RAW", "3") '정지 화면
+                C_ADB.COM_SCREEN(0, "SET/" & C_창이름 & "_SCR.RAW", "3") '정지 화면
             Case 11
         End Select
 

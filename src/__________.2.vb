@@ -312,9 +312,9 @@ Public Class 스크립_게임설정_폼
         C_시작시간 = Now()
         Select Case ADB구분
             Case 1
-                C_ADB.COM_SCREEN(1, "SET\" & C_창이름 & "_SCR.RAW", "3")
+                C_ADB.COM_SCREEN(1, "SET/" & C_창이름 & "_SCR.RAW", "3")
             Case 2
-                C_ADB.COM_SCREEN(0, "SET\" & C_창이름 & "_SCR.RAW", "3")
+                C_ADB.COM_SCREEN(0, "SET/" & C_창이름 & "_SCR.RAW", "3")
             Case Else
         End Select
     End Sub

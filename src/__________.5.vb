@@ -1017,7 +1017,7 @@ Module 스크립_클래스_모듈
                         스킬리스트.Items.Item(스킬번호).Tag = 게임이니셜 & "_SKILL" & Trim(스킬번호)
                         임시스크립 = "# Start of Script" & vbCrLf & "Type = user" & vbCrLf & "speed = 1.0" & vbCrLf & "start data >> " & vbCrLf
                         셋_스킬스크립(임시트리.Nodes.Item(0), 임시스크립)
-                        임시파일명 = "SET\" & 스킬리스트.Items.Item(스킬번호).Tag & ".TXT"
+                        임시파일명 = "SET/" & 스킬리스트.Items.Item(스킬번호).Tag & ".TXT"
                         Dim SW As New StreamWriter(임시파일명, False)
                         SW.Write(임시스크립)
                         SW.Close()
@@ -1302,9 +1302,9 @@ Module 스크립_클래스_모듈
                 If 영역.X = -1 And 영역.Y = -1 Then Return 영역
                 ' Mode 0 captures one extra pixel around the template.
                 If 서치방식 = 0 Then 영역 = C_스크립.셋_주변좌표(영역)
-                C_ADB.COM_RAW("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
+                C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
 
-                스크랩 = C_ADB.RAW2IMG("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
+                스크랩 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
 
                 영역넘버 = 이미지판단_루틴(임시좌표노드, 스크랩, 임시좌표노드.EFF_1, 임시좌표노드.EFF_2, 임시좌표노드.EFF_3, 임시좌표노드.IMG_RATE, 0, New Point(0, 0))
                 If 영역넘버.X < 0 Then Return 영역넘버
@@ -1324,13 +1324,13 @@ Module 스크립_클래스_모듈
                 If 서치방식 = 1 Then
                     영역 = 스크립_영역_지정_루틴(노드, 서치방식, 그룹범위, 임시좌표노드, 0)
                     If 영역.X = -1 And 영역.Y = -1 Then Return 영역
-                    C_ADB.COM_RAW("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
-                    스크랩 = C_ADB.RAW2IMG("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
+                    C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
+                    스크랩 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
                 ElseIf 일괄검색 = 1 Then
                     검색영역 = 스크립_영역_지정_루틴(노드, 2, 그룹범위, 임시좌표노드, 0)
                     If 검색영역.X = -1 And 검색영역.Y = -1 Then Return 검색영역
-                    C_ADB.COM_RAW("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 검색영역, "")
-                    스크랩 = C_ADB.RAW2IMG("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 검색영역, 검색영역)
+                    C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 검색영역, "")
+                    스크랩 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 검색영역, 검색영역)
                 Else
                     ' Without a batch capture, a full screen is taken first. Each child below then
                     ' calls COM_RAW_PULL for its own area.
@@ -1351,8 +1351,8 @@ Module 스크립_클래스_모듈
                             임시영역 = 임시좌표노드.XYWH
 
                             If 일괄검색 = 0 Then
-                                C_ADB.COM_RAW_PULL("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
-                                스크랩 = C_ADB.RAW2IMG("Set\" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
+                                C_ADB.COM_RAW_PULL("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, "")
+                                스크랩 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & C_스크립.게임이니셜 & "P", 영역, 영역)
                             End If
                         End If
                     End If

@@ -142,8 +142,8 @@ Public Class 스크립_프리뷰_폼
             End If
             Try
                 ' Capture errors are swallowed, which leaves the blank bitmap.
-                C_ADB.COM_RAW("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
-                클릭비트맵 = C_ADB.RAW2IMG("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 임시렉)
+                C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
+                클릭비트맵 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 임시렉)
             Catch ex As Exception
 
             End Try
@@ -191,8 +191,8 @@ Public Class 스크립_프리뷰_폼
             End If
 
             Try
-                C_ADB.COM_RAW("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
-                클릭비트맵 = C_ADB.RAW2IMG("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 좌표)
+                C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
+                클릭비트맵 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 좌표)
             Catch ex As Exception
 
             End Try
@@ -238,8 +238,8 @@ Public Class 스크립_프리뷰_폼
             End If
 
             Try
-                C_ADB.COM_RAW("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
-                클릭비트맵 = C_ADB.RAW2IMG("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 마우스클릭좌표)
+                C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, "")
+                클릭비트맵 = C_ADB.RAW2IMG("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", 임시렉, 마우스클릭좌표)
 
 
             Catch ex As Exception
@@ -318,9 +318,9 @@ Public Class 스크립_프리뷰_폼
             Exit Sub
         End If
 
-        C_ADB.COM_RAW("SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", "")
+        C_ADB.COM_RAW("SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P", "")
 
-        미리보기_창.Image = C_ADB.RAW2IMG(1, "SET\" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P")
+        미리보기_창.Image = C_ADB.RAW2IMG(1, "SET/" & C_선택셋팅파일명 & "." & 스크립_클래스_모듈.C_스크립.게임이니셜 & "P")
         이미지_외부이미지가져오기_버튼.Tag = "1"
         미리보기_배경색_바탕.BackColor = Color.LightSkyBlue
         미리보기_창.Refresh()
@@ -482,9 +482,9 @@ Public Class 스크립_프리뷰_폼
         C_시작시간 = Now
         Select Case ADB구분
             Case 1
-                C_ADB.COM_SCREEN(1, "SET\" & C_창이름 & "_SCR.RAW", "3")
+                C_ADB.COM_SCREEN(1, "SET/" & C_창이름 & "_SCR.RAW", "3")
             Case 2
-                C_ADB.COM_SCREEN(0, "SET\" & C_창이름 & "_SCR.RAW", "3")
+                C_ADB.COM_SCREEN(0, "SET/" & C_창이름 & "_SCR.RAW", "3")
             Case 11 '안드로이드 스크린샷 그레이 빠른것
 
         End Select
