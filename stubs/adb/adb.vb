@@ -4,9 +4,6 @@
 ' it, else screen.png beside this program. Its /sdcard is the folder sdcard/ beside this program,
 ' its state (connected addresses, resumed activity, boot time) is kept in device.txt there, and
 ' every input it receives is appended as one line to input.log there.
-Imports System.IO
-Imports System.Text
-Imports System.Drawing.Imaging
 
 Module 기기_대역
     Private ReadOnly 폴더 As String = AppDomain.CurrentDomain.BaseDirectory

@@ -1,6 +1,3 @@
-Imports System.Drawing.Imaging
-Imports System.Runtime.InteropServices
-
 ''' <summary>
 ''' The device jobs through the program's forms and ADB_CLASS, against the adb stand-in that the
 ''' build lays out beside sysanex.exe (adb/adb, adb2 …). Its screen is the picture drawn here, named
