@@ -131,36 +131,20 @@ Partial Public Class 스크립_메인_폼
     End Sub
 
     ''' <summary>
-    ''' Arrow keys would move the focus away from the hidden 포커스 button, so they are taken as
-    ''' input. A plain arrow walks the selection (up and down to the sibling, left to the parent,
-    ''' right to the next step); while it is held, 키다운중 keeps the property form from following.
+    ''' Carries out the shortcuts that the menus and tooltips name, through the routines that their
+    ''' items and buttons call; Insert and Delete alone insert and delete a step. Start, stop and one
+    ''' step act on the main editor as the 테스트 menu does. Arrow keys would move the focus away from
+    ''' the hidden 포커스 button, so they are taken as input; a plain arrow walks the selection (up and
+    ''' down to the sibling, left to the parent, right to the next step), and while it is held
+    ''' 키다운중 keeps the property form from following.
     ''' </summary>
     Private Sub 포커스_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles 포커스.PreviewKeyDown
-        Dim 다음노드 As TreeNode = Nothing
-        Select Case e.KeyData
-            Case Keys.Up : 다음노드 = V_선택노드.PrevNode
-            Case Keys.Down : 다음노드 = V_선택노드.NextNode
-            Case Keys.Left : 다음노드 = V_선택노드.Parent
-            Case Keys.Right : If V_선택노드.Nodes.Count > 0 Then 다음노드 = V_선택노드.Nodes(0)
-        End Select
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.IsInputKey = True
-        If 다음노드 Is Nothing Then Exit Sub
-        키다운중 = 1
-        V_선택노드 = 다음노드
-        선택상하좌우_루틴()
-    End Sub
-
-    ''' <summary>
-    ''' Carries out the shortcuts that the menus and tooltips name, through the routines that their
-    ''' items and buttons call. Insert and Delete alone insert and delete a step. Start, stop and
-    ''' one step act on the main editor as the 테스트 menu does.
-    ''' </summary>
-    Private Sub 포커스_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 포커스.KeyUp
-        If 키다운중 = 1 Then
-            키다운중 = 0
-            If 내부외부상황 = 0 Then C_스크립_속성_폼.셋_설정값_표시(0)
-        End If
         Select Case e.KeyData
+            Case Keys.Up : 선택_이동(V_선택노드.PrevNode)
+            Case Keys.Down : 선택_이동(V_선택노드.NextNode)
+            Case Keys.Left : 선택_이동(V_선택노드.Parent)
+            Case Keys.Right : If V_선택노드.Nodes.Count > 0 Then 선택_이동(V_선택노드.Nodes(0))
             Case Keys.F3 : C_스크립_메인_폼.스크립_테스트_버튼_루틴()
             Case Keys.F4 : C_스크립_메인_폼.스크립_테스트_스톱_버튼_루틴()
             Case Keys.F5 : C_스크립_메인_폼.스크립_테스트1회_버튼_루틴()
@@ -180,6 +164,22 @@ Partial Public Class 스크립_메인_폼
             Case Keys.Control Or Keys.Right : S스크립_오른쪽이동_루틴()
             Case Keys.Control Or Keys.Multiply, Keys.Control Or Keys.Shift Or Keys.D8 : S스크립_책갈피_루틴()
         End Select
+    End Sub
+
+    Private Sub 선택_이동(ByVal 노드 As C_TREENode)
+        If 노드 Is Nothing Then Exit Sub
+        키다운중 = 1
+        V_선택노드 = 노드
+        선택상하좌우_루틴()
+    End Sub
+
+    ''' <summary>
+    ''' When the arrow that walked the selection is let go, the property form shows the step.
+    ''' </summary>
+    Private Sub 포커스_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 포커스.KeyUp
+        If 키다운중 = 0 Then Exit Sub
+        키다운중 = 0
+        If 내부외부상황 = 0 Then C_스크립_속성_폼.셋_설정값_표시(0)
     End Sub
 
 End Class
