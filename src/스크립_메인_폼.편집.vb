@@ -2,12 +2,13 @@ Partial Public Class 스크립_메인_폼
 
     ''' <summary>
     ''' Puts a fresh default script (메인 › 시작서브, 진행서브) into the editor and selects it. The
-    ''' default file name makes Save ask for a name.
+    ''' default file name makes Save ask for a name, and the script counts as unedited.
     ''' </summary>
     Public Sub 스크립트_기본값_불러오기()
         If 내부외부상황 = 1 Then C_외부스크립.셋_초기화() Else C_스크립.셋_초기화()
         파일열기_대화상자.FileName = C_실행경로 & "\SCRIPT\SCRIPT.ST1"
         If 내부외부상황 = 0 Then 기본메인_폼.Text = "sysanex 매니저"
+        스크립편집중 = False
         스크립트_트리_표시()
     End Sub
 
