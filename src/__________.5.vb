@@ -2239,7 +2239,7 @@ Module 스크립_클래스_모듈
     ''' Format32bppRgb ignores.
     ''' </summary>
     Public Function 변수2이미지_루틴(ByVal 리턴변수(,,) As Byte, ByVal 가로 As Integer, ByVal 세로 As Integer) As Bitmap
-        Dim 새이미지 As New Bitmap(가로, 세로)
+        Dim 새이미지 As New Bitmap(가로, 세로, PixelFormat.Format32bppRgb)
         Dim 임시비트맵 As Imaging.BitmapData = 새이미지.LockBits(New Rectangle(0, 0, 가로, 세로), ImageLockMode.ReadWrite, PixelFormat.Format32bppRgb)
         Dim 포인터 As IntPtr = 임시비트맵.Scan0
         Dim 바디 As Integer = 임시비트맵.Stride
