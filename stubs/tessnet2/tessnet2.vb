@@ -37,12 +37,13 @@ Namespace tessnet2
                 part.UnlockBits(data)
             End Using
 
-            ' tesseract makes up a word or two on a line of one colour, which holds no text.
+            ' tesseract makes up a word or two on a line of one colour, which holds no text: a line
+            ' whose colours all stay within 24 of its first pixel's is not read.
             Dim text As String = ""
             Dim blank As Boolean = True
             For y As Integer = 0 To rect.Height - 1
                 For i As Integer = 0 To rect.Width * 3 - 1
-                    If bytes(y * data.Stride + i) <> bytes(i Mod 3) Then blank = False
+                    If Math.Abs(CInt(bytes(y * data.Stride + i)) - bytes(i Mod 3)) > 24 Then blank = False
                 Next
             Next
             If Not blank Then text = Read(bytes, rect.Size)
