@@ -5,6 +5,12 @@ Imports sysanex.트리뷰_모듈
 ''' pause label, on scripts built here in C_스크립 as the property form's Apply stores steps.
 ''' </summary>
 Public Class RunnerTests
+    Implements IDisposable
+
+    ''' <summary>Each test leaves the default script in the editor, as the program starts.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI.실행(Sub() C_스크립_메인_폼.스크립트_기본값_불러오기())
+    End Sub
 
     Private Shared Function 단계(ByVal 부모 As TreeNode, ByVal 이름 As String, ByVal 타입 As String, Optional ByVal 값1 As String = "", Optional ByVal 값2 As String = "", Optional ByVal 구분 As String = "", Optional ByVal 상수 As String = "0") As C_TREENode
         Dim 노드 As New C_TREENode(이름, 이름, 타입) With {.VAL1 = 값1, .VAL2 = 값2, .EXT1 = 구분, .EXT2 = 상수, .REMARK = "0", .LOG = "0"}
@@ -20,9 +26,9 @@ Public Class RunnerTests
         Return C_스크립.배열검색2노드_루틴(이름, "0", 0).VALUE
     End Function
 
-    ''' <summary>A fresh script with the groups named, and a 함수서브 for each name in 함수들.</summary>
+    ''' <summary>A new script in the editor with the groups named, and a 함수서브 for each name in 함수들.</summary>
     Private Shared Sub 새스크립트(ByVal 그룹들 As String(), ParamArray 함수들 As String())
-        C_스크립.셋_초기화()
+        C_스크립_메인_폼.스크립트_기본값_불러오기()
         For Each 이름 In 그룹들
             C_스크립.좌표변수.Nodes.Add(New L_TREENode(이름, 이름))
         Next
@@ -57,9 +63,7 @@ Public Class RunnerTests
                   작업스크립트()
                   Dim 파일 = Path.Combine(Path.GetTempPath(), "runner_job.ST1")
                   Assert.True(C_스크립.스크립_저장_루틴(파일))
-                  C_스크립.셋_초기화()
-                  C_스크립.스크립트리.Nodes.Clear()
-                  Assert.True(C_스크립.스크립_불러오기_루틴(파일))
+                  C_스크립_메인_폼.스크립트_데이터_불러오기(파일)
 
                   폼.ICD_테스트_시작_버튼.PerformClick()
 
@@ -83,12 +87,10 @@ Public Class RunnerTests
         Dim 폼 = UI.메인()
         UI.실행(Sub()
                   작업스크립트()
-                  C_현재작업노드 = C_스크립.스크립트리
-                  C_스크립_메인_폼.셋_노드선택()
                   Dim 걸음 As New List(Of String)
                   For i = 1 To 9
                       C_스크립_메인_폼.스크립_테스트1회_버튼_루틴()
-                      걸음.Add(C_현재작업노드.Name & "," & 값("값"))
+                      걸음.Add(C_스크립_메인_폼.TreeView4.SelectedNode.Name & "," & 값("값"))
                       Assert.Equal(0, C_스크립_실행_폼.C_작동중)
                   Next
                   Assert.Equal({"시작서브,", "초기값,", "진행서브,10", "세번,10", "부르기,10", "함수1,10", "더하기,10", "돌려주기,11", "크기,11"}, 걸음)
