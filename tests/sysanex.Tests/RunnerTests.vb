@@ -1,5 +1,3 @@
-Imports sysanex.트리뷰_모듈
-
 ''' <summary>
 ''' The runner (스크립_실행_폼) through the editor's 시작 / 한단계 / 멈춤 routines and the main window's
 ''' pause label, on scripts built here in C_스크립 as the property form's Apply stores steps.
