@@ -147,7 +147,7 @@ Public Class DeviceTests
     End Sub
 
     ''' <summary>Connects by Wi-Fi through the connection window, as a user does, unless connected.</summary>
-    Private Shared Sub 연결(ByVal 폼 As 기본메인_폼)
+    Friend Shared Sub 연결(ByVal 폼 As 기본메인_폼)
         If C_기기연결 Then Exit Sub
         와이파이_연결(접속창_열기(폼))
     End Sub

@@ -10,22 +10,22 @@ Public Class RunnerTests
         UI.실행(Sub() C_스크립_메인_폼.스크립트_기본값_불러오기())
     End Sub
 
-    Private Shared Function 단계(ByVal 부모 As TreeNode, ByVal 이름 As String, ByVal 타입 As String, Optional ByVal 값1 As String = "", Optional ByVal 값2 As String = "", Optional ByVal 구분 As String = "", Optional ByVal 상수 As String = "0") As C_TREENode
+    Friend Shared Function 단계(ByVal 부모 As TreeNode, ByVal 이름 As String, ByVal 타입 As String, Optional ByVal 값1 As String = "", Optional ByVal 값2 As String = "", Optional ByVal 구분 As String = "", Optional ByVal 상수 As String = "0") As C_TREENode
         Dim 노드 As New C_TREENode(이름, 이름, 타입) With {.VAL1 = 값1, .VAL2 = 값2, .EXT1 = 구분, .EXT2 = 상수, .REMARK = "0", .LOG = "0"}
         부모.Nodes.Add(노드)
         Return 노드
     End Function
 
-    Private Shared Function 서브(ByVal 이름 As String) As C_TREENode
+    Friend Shared Function 서브(ByVal 이름 As String) As C_TREENode
         Return C_스크립.스크립트리.Nodes(이름)
     End Function
 
-    Private Shared Function 값(ByVal 이름 As String) As String
+    Friend Shared Function 값(ByVal 이름 As String) As String
         Return C_스크립.배열검색2노드_루틴(이름, "0", 0).VALUE
     End Function
 
     ''' <summary>A new script in the editor with the groups named, and a 함수서브 for each name in 함수들.</summary>
-    Private Shared Sub 새스크립트(ByVal 그룹들 As String(), ParamArray 함수들 As String())
+    Friend Shared Sub 새스크립트(ByVal 그룹들 As String(), ParamArray 함수들 As String())
         C_스크립_메인_폼.스크립트_기본값_불러오기()
         For Each 이름 In 그룹들
             C_스크립.좌표변수.Nodes.Add(New L_TREENode(이름, 이름))
