@@ -2516,7 +2516,7 @@ Module ADB_모듈
                 Return False
             End If
 
-            If CMD_준비(1, ADB파일 & 구분번호, " -s " & 제어디바이스이름 & " pull /sdcard/PS" & 구분번호 & " " & 파일명, 0, 9000) = "응답없음" Then
+            If CMD_준비(1, ADB파일 & 구분번호, " -s " & 제어디바이스이름 & " pull /sdcard/PS" & 구분번호 & " """ & 파일명 & """", 0, 9000) = "응답없음" Then
                 Return False
             End If
             ' Lets queued UI messages run before the file is opened.

@@ -146,10 +146,13 @@ Public Class DeviceTests
               End Sub)
     End Sub
 
-    ''' <summary>Connects by Wi-Fi through the connection window, as a user does, unless connected.</summary>
+    ''' <summary>
+    ''' Connects by Wi-Fi through the connection window, as a user does, unless connected; the
+    ''' script then scales to the device as connecting makes it.
+    ''' </summary>
     Friend Shared Sub 연결(ByVal 폼 As 기본메인_폼)
-        If C_기기연결 Then Exit Sub
-        와이파이_연결(접속창_열기(폼))
+        If Not C_기기연결 Then 와이파이_연결(접속창_열기(폼))
+        C_스크립_게임설정_폼.셋_게임창설정(0)
     End Sub
 
     Private Shared Function 접속창_열기(ByVal 폼 As 기본메인_폼) As 접속_폼

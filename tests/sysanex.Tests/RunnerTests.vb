@@ -5,6 +5,12 @@
 Public Class RunnerTests
     Implements IDisposable
 
+    ''' <summary>시작 runs only with a device connected.</summary>
+    Public Sub New()
+        Dim 폼 = UI.메인()
+        UI.실행(Sub() DeviceTests.연결(폼))
+    End Sub
+
     ''' <summary>Each test leaves the default script in the editor, as the program starts.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         UI.실행(Sub() C_스크립_메인_폼.스크립트_기본값_불러오기())
