@@ -107,6 +107,11 @@ Public Class DeviceStepTests
                   명령문.EXT2 = "0"
                   입력들()
                   Assert.DoesNotContain("com.sysanex.game", C_ADB.COM_DEVICES_CONSOL("shell dumpsys activity"))
+                  ' [실행앱] is the app that was in front at 시작.
+                  C_ADB.COM_DEVICES_CONSOL("shell am start -n com.sysanex.game/.Main")
+                  명령문.VAL1 = "[실행앱]"
+                  입력들()
+                  Assert.DoesNotContain("com.sysanex.game", C_ADB.COM_DEVICES_CONSOL("shell dumpsys activity"))
               End Sub)
     End Sub
 
