@@ -133,7 +133,7 @@ Public Class 스크립_제어판_폼
         End If
         ' The form's MinimumSize and MaximumSize clamp the result to 459 to 800. A rightmost
         ' widget edge at 330 gives 399, which is raised to 459.
-        Me.Width = tmpw + 69
+        Me.Width = Math.Min(Math.Max(tmpw + 69, MinimumSize.Width), MaximumSize.Width)
 
         Me.Refresh()
         셋_뉴_폼_변수값로딩()
@@ -314,6 +314,7 @@ Public Class 스크립_제어판_폼
     End Sub
 
     Private Sub 컨트롤_패널_MouseDown(sender As Object, e As MouseEventArgs) Handles 컨트롤_패널.MouseDown
+        Dim p As Point = 컨트롤_패널.PointToClient(MousePosition) : e = New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, 0)
 
         Me.탭이동_패널.Visible = False
         Me.탭이동_취소_라벨.Visible = False
@@ -353,6 +354,7 @@ Public Class 스크립_제어판_폼
     End Sub
 
     Private Sub 컨트롤_패널_MouseMove(sender As Object, e As MouseEventArgs) Handles 컨트롤_패널.MouseMove
+        Dim p As Point = 컨트롤_패널.PointToClient(MousePosition) : e = New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, 0)
 
         If 눌림2 = 5 Then
             If V_선택컨트롤번호 > 0 Then
@@ -387,6 +389,7 @@ Public Class 스크립_제어판_폼
     End Sub
 
     Private Sub 컨트롤_패널_MouseUp(sender As Object, e As MouseEventArgs) Handles 컨트롤_패널.MouseUp
+        Dim p As Point = 컨트롤_패널.PointToClient(MousePosition) : e = New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, 0)
         Dim i As Integer
         ' 패널번호.X is the cell under the pointer and .Y is the widget there. The outline is set to
         ' -1 and repainted first so no yellow rectangle is left behind.
@@ -532,6 +535,7 @@ Public Class 스크립_제어판_폼
             선택_컨트롤.활성화 = False
             선택_컨트롤.Visible = False
             선택_컨트롤.Enabled = False
+            선택_컨트롤.연동변수 = S_컨트롤_연동_콤보.SelectedItem
 
             ' Index 0 means an add, so a new widget is appended and filled from the scratch.
             ' Otherwise the scratch is copied back into the widget being edited.

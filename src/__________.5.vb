@@ -462,7 +462,7 @@ Module 스크립_클래스_모듈
                 If System.IO.File.Exists(파일명) Then
                     System.IO.File.Delete(파일명)
                 End If
-                Dim 게임비트맵PNG파일명 As String = 파일명.Replace(".ST1", "_MAIN.PNG")
+                Dim 게임비트맵PNG파일명 As String = 파일명.Replace(".ST1", "_MAIN.PNG").Replace("\", "/")
                 Try
                     게임비트맵.Save(게임비트맵PNG파일명, ImageFormat.Png)
                 Catch ex As Exception
@@ -774,7 +774,7 @@ Module 스크립_클래스_모듈
                 Dim 비트맵그라픽2 As Graphics = Graphics.FromImage(임시비트맵2)
                 높이 = 0
                 리스트_이미지저장_루틴(임시트리, 높이, 비트맵그라픽2)
-                임시비트맵2.Save(파일명.Replace(".ST1", ".png"), ImageFormat.Png)
+                임시비트맵2.Save(파일명.Replace(".ST1", ".png").Replace("\", "/"), ImageFormat.Png)
             Catch ex As Exception
 
             End Try

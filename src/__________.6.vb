@@ -1117,6 +1117,7 @@ Public Class 스크립_프리뷰_폼
     End Sub
 
     Private Sub 미리보기_배경패널_PreviewKeyDown(sender As System.Object, e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles 미리보기_배경패널.PreviewKeyDown
+        e.IsInputKey = True
         ' An X of -1 means nothing is picked yet, so keys do nothing. They also do nothing during
         ' a mouse drag.
         If 마우스클릭좌표.X <> -1 Then
