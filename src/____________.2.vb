@@ -607,6 +607,7 @@ Public Class 스크립_좌표변수박스_폼
             V_선택노드.Parent.Nodes.Insert(V_선택노드.Index - 1, 복사노드)
 
             V_선택노드.Remove()
+            트리_인덱스_계산루틴()
             변수리스트_트리.SelectedNode = 복사노드
 
 
@@ -630,6 +631,7 @@ Public Class 스크립_좌표변수박스_폼
             V_선택노드.Parent.Nodes.Insert(V_선택노드.Index + 2, 복사노드)
 
             V_선택노드.Remove()
+            트리_인덱스_계산루틴()
             변수리스트_트리.SelectedNode = 복사노드
 
             If 내부외부상황 = 0 Then

@@ -9,6 +9,8 @@ Public Module UI
     Private 마샬 As Control
     Private ReadOnly 답들 As New Queue(Of Object)
     Public ReadOnly 메시지들 As New List(Of String)
+    Private 파일상자 As Form
+    Private 열린때 As Date
 
     Public Sub 실행(ByVal 작업 As Action)
         If 마샬 Is Nothing Then 시작()
@@ -49,6 +51,10 @@ Public Module UI
     Private Sub 상자_답하기()
         For Each 폼 In Application.OpenForms.Cast(Of Form)().ToList()
             If Not 폼.Modal OrElse 폼.IsDisposed Then Continue For
+            ' Mono's file dialog makes thumbnails on a thread that waits on this one, and closing it
+            ' before they are done never returns; so a file dialog is answered after a second.
+            If 폼.GetType().Name = "DialogForm" AndAlso 폼 IsNot 파일상자 Then 파일상자 = 폼 : 열린때 = Now
+            If 폼 Is 파일상자 AndAlso Now < 열린때.AddSeconds(1) Then Continue For
             Dim 답 As Object = DialogResult.Cancel
             SyncLock 답들
                 If 답들.Count > 0 Then 답 = 답들.Dequeue()
