@@ -175,33 +175,13 @@ Public Class DeviceTests
         기다리기(Function() Not 접속.접속용_백그라운드.IsBusy)
     End Sub
 
-    Private Shared Function 실시간_스크린샷(ByVal 폼 As 기본메인_폼) As 스크립_프리뷰_폼
+    Friend Shared Function 실시간_스크린샷(ByVal 폼 As 기본메인_폼) As 스크립_프리뷰_폼
         폼.IMD_미리보기창.PerformClick()
         Dim 프리뷰 = C_스크립_프리뷰_폼
         누르기(프리뷰.이미지스샷_버튼)
         기다리기(Function() Not 프리뷰.미리보기용_백그라운드.IsBusy AndAlso 프리뷰.미리보기_창.Image IsNot Nothing)
         Return 프리뷰
     End Function
-
-    ''' <summary>A mouse click as Windows Forms raises it: Click, then MouseClick.</summary>
-    Private Shared Sub 누르기(ByVal 대상 As Control)
-        호출(대상, "OnClick", EventArgs.Empty)
-        호출(대상, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-    End Sub
-
-    Private Shared Sub 호출(ByVal 대상 As Control, ByVal 이름 As String, ByVal 인자 As EventArgs)
-        GetType(Control).GetMethod(이름, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(대상, {인자})
-    End Sub
-
-    ''' <summary>Pumps the UI thread until the condition holds, at most 20 s.</summary>
-    Private Shared Sub 기다리기(ByVal 조건 As Func(Of Boolean))
-        Dim 끝 = Now.AddSeconds(20)
-        Do Until 조건()
-            Assert.True(Now < 끝, "time-out")
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
 
     Private Shared Sub 같은그림(ByVal 기대 As Bitmap, ByVal 실제 As Image)
         Assert.Equal(기대.Size, 실제.Size)

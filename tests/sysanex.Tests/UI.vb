@@ -88,4 +88,24 @@ Public Module UI
         스레드.Start()
         준비.WaitOne()
     End Sub
+
+    ''' <summary>A mouse click as Windows Forms raises it: Click, then MouseClick.</summary>
+    Public Sub 누르기(ByVal 대상 As Control)
+        호출(대상, "OnClick", EventArgs.Empty)
+        호출(대상, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+    End Sub
+
+    Public Sub 호출(ByVal 대상 As Control, ByVal 이름 As String, ByVal 인자 As EventArgs)
+        GetType(Control).GetMethod(이름, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(대상, {인자})
+    End Sub
+
+    ''' <summary>Pumps the UI thread until the condition holds, at most 20 s.</summary>
+    Public Sub 기다리기(ByVal 조건 As Func(Of Boolean))
+        Dim 끝 = Now.AddSeconds(20)
+        Do Until 조건()
+            Assert.True(Now < 끝, "time-out")
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
 End Module

@@ -9,7 +9,7 @@ Public Class WindowTests
     Public Sub 미리보기에서_끌고_화살표로_옮긴_영역은_엔터로_좌표상자_이미지상자_속성창_멀티스샷창에_간다()
         Dim 폼 = 새스크립트()
         UI.실행(Sub()
-                  Dim 프리뷰 = 스샷(폼)
+                  Dim 프리뷰 = DeviceTests.실시간_스크린샷(폼)
                   Dim 고르기 = Function() As Rectangle
                                 끌기(프리뷰.미리보기_창, New Point(50, 40), New Point(90, 70))
                                 Dim 끈 = 프리뷰.마우스클릭좌표
@@ -52,7 +52,7 @@ Public Class WindowTests
     Public Sub 스포이드는_미리보기와_미니뷰에서_고른_좌표를_좌표상자와_속성창에_넣는다()
         Dim 폼 = 새스크립트()
         UI.실행(Sub()
-                  Dim 프리뷰 = 스샷(폼)
+                  Dim 프리뷰 = DeviceTests.실시간_스크린샷(폼)
                   프리뷰.마우스클릭좌표 = New Rectangle(120, 80, 30, 20)
                   폼.IMD_변수목록창.PerformClick()
                   Dim 박스 = C_스크립_좌표변수박스_폼
@@ -176,7 +176,7 @@ Public Class WindowTests
     Public Sub 게임설정은_이름과_배치를_적용하고_기기해상도로_좌표를_바꾸고_시작아이콘과_표지를_저장한다()
         Dim 폼 = 새스크립트()
         UI.실행(Sub()
-                  연결(폼)
+                  DeviceTests.연결(폼)
                   CType(C_스크립.좌표변수.Nodes(0), L_TREENode).XYXY = New Rectangle(100, 200, 0, 0)
                   폼.IMD_게임설정창.PerformClick()
                   Dim 설정 = C_스크립_게임설정_폼
@@ -249,31 +249,12 @@ Public Class WindowTests
     Private Shared Function 새스크립트() As 기본메인_폼
         Dim 폼 = UI.메인()
         UI.실행(Sub()
-                  연결(폼)
+                  DeviceTests.연결(폼)
                   C_스크립_메인_폼.스크립편집중 = False
                   UI.대답(DialogResult.Yes)
                   폼.IMD_새문서.PerformClick()
               End Sub)
         Return 폼
-    End Function
-
-    ''' <summary>Connects by Wi-Fi through the connection window, unless connected.</summary>
-    Private Shared Sub 연결(ByVal 폼 As 기본메인_폼)
-        If C_기기연결 Then Exit Sub
-        폼.IMD_기기연동.PerformClick()
-        기다리기(Function() Not C_접속_폼.접속용_백그라운드.IsBusy)
-        C_접속_폼.와이파이주소_라벨.Text = "127.0.0.2:5555"
-        누르기(C_접속_폼.WIFI연결_버튼)
-        누르기(C_접속_폼.메세지_오케이_버튼)
-        기다리기(Function() Not C_접속_폼.접속용_백그라운드.IsBusy AndAlso Not C_접속_폼.Visible)
-    End Sub
-
-    Private Shared Function 스샷(ByVal 폼 As 기본메인_폼) As 스크립_프리뷰_폼
-        폼.IMD_미리보기창.PerformClick()
-        Dim 프리뷰 = C_스크립_프리뷰_폼
-        누르기(프리뷰.이미지스샷_버튼)
-        기다리기(Function() Not 프리뷰.미리보기용_백그라운드.IsBusy AndAlso 프리뷰.미리보기_창.Image IsNot Nothing)
-        Return 프리뷰
     End Function
 
     ''' <summary>Enters the picture, presses at 시작, moves to 끝 and releases there.</summary>
@@ -309,23 +290,4 @@ Public Class WindowTests
         호출(판.컨트롤_패널, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
-    ''' <summary>A mouse click as Windows Forms raises it: Click, then MouseClick.</summary>
-    Private Shared Sub 누르기(ByVal 대상 As Control)
-        호출(대상, "OnClick", EventArgs.Empty)
-        호출(대상, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-    End Sub
-
-    Private Shared Sub 호출(ByVal 대상 As Control, ByVal 이름 As String, ByVal 인자 As EventArgs)
-        GetType(Control).GetMethod(이름, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(대상, {인자})
-    End Sub
-
-    ''' <summary>Pumps the UI thread until the condition holds, at most 20 s.</summary>
-    Private Shared Sub 기다리기(ByVal 조건 As Func(Of Boolean))
-        Dim 끝 = Now.AddSeconds(20)
-        Do Until 조건()
-            Assert.True(Now < 끝, "time-out")
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
 End Class
