@@ -277,7 +277,7 @@ Partial Class 접속_폼
         Me.디바이스_리스트_뷰.Name = "디바이스_리스트_뷰"
         Me.디바이스_리스트_뷰.ReadOnly = True
         Me.디바이스_리스트_뷰.RowHeadersVisible = False
-        Me.디바이스_리스트_뷰.RowTemplate.Height = 15
+        Me.디바이스_리스트_뷰.RowTemplate.Height = 20
         Me.디바이스_리스트_뷰.RowTemplate.ReadOnly = True
         Me.디바이스_리스트_뷰.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.디바이스_리스트_뷰.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect

@@ -313,6 +313,9 @@ Public Class 기본메인_폼
     End Sub
 
     Private Sub IMD_테스트_시작_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IMD_테스트_시작.Click, ICD_테스트_시작_버튼.Click
+        ' From the menu the run starts once the item's Click is over: until then Mono's menu keeps
+        ' the mouse and the keys, and 멈춤 and the pause label could not reach the run.
+        If sender Is IMD_테스트_시작 Then BeginInvoke(New MethodInvoker(AddressOf C_스크립_메인_폼.스크립_테스트_버튼_루틴)) : Exit Sub
         C_스크립_메인_폼.스크립_테스트_버튼_루틴()
     End Sub
     Private Sub ICD_테스트_1회시작_버튼_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IMD_테스트_1회시작.Click, ICD_테스트_1회시작_버튼.Click

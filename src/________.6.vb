@@ -584,7 +584,7 @@ Partial Public Class 스크립_메인_폼
         If InStr(파일열기_대화상자.FileName, "\SCRIPT\Sample", CompareMethod.Text) > 1 Then ' SCRIPT\Sample
             S스크립_다른이름저장_버튼_루틴()
             Exit Sub
-        ElseIf 파일열기_대화상자.FileName = C_실행경로 & "\SCRIPT\SCRIPT.ST1" Then ' 파일 열기 이름 같으면	
+        ElseIf 파일열기_대화상자.FileName.Replace("/", "\") = (C_실행경로 & "\SCRIPT\SCRIPT.ST1").Replace("/", "\") Then ' 파일 열기 이름 같으면	
             S스크립_다른이름저장_버튼_루틴()
             Exit Sub
         End If

@@ -58,7 +58,7 @@ Public Class 스크립_미니뷰_폼
 
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.", MsgBoxStyle.OkOnly, Nothing)
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If
@@ -82,7 +82,7 @@ Public Class 스크립_미니뷰_폼
 
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.", MsgBoxStyle.OkOnly, Nothing)
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If

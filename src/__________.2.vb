@@ -178,7 +178,7 @@ Public Class 스크립_게임설정_폼
     Private Sub S스크립_해상도_다시찍기_Click(sender As Object, e As EventArgs) Handles S스크립_해상도_다시찍기.Click
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.")
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If
@@ -291,7 +291,7 @@ Public Class 스크립_게임설정_폼
 
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.")
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If

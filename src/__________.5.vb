@@ -433,7 +433,7 @@ Module 스크립_클래스_모듈
                 If 스크립_스크립트명_중복확인_루틴(좌표변수) = False Then Return False
                 If 스크립_스크립트명_중복확인_루틴(이미지변수) = False Then Return False
                 ' Saving over the default script name or over sample files is refused.
-                If 파일명 = C_실행경로 & "\SCRIPT\SCRIPT.ST1" Then
+                If 파일명.Replace("/", "\") = (C_실행경로 & "\SCRIPT\SCRIPT.ST1").Replace("/", "\") Then
                     MsgBox("기본파일명입니다. 바꿔주세요")
                     Return False
                 End If

@@ -136,7 +136,7 @@ Public Class 스크립_프리뷰_폼
             ' same block guards every device call in this form.
             If C_기기연결 = False Then
                 MsgBox("연결된 디바이스가 없습니다.")
-                If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+                If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
                 C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
                 Exit Sub
             End If
@@ -185,7 +185,7 @@ Public Class 스크립_프리뷰_폼
 
             If C_기기연결 = False Then
                 MsgBox("연결된 디바이스가 없습니다.")
-                If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+                If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
                 C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
                 Exit Sub
             End If
@@ -232,7 +232,7 @@ Public Class 스크립_프리뷰_폼
         If 이미지_외부이미지가져오기_버튼.Tag = "0" Then
             If C_기기연결 = False Then
                 MsgBox("연결된 디바이스가 없습니다.")
-                If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+                If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
                 C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
                 Exit Sub
             End If
@@ -313,7 +313,7 @@ Public Class 스크립_프리뷰_폼
 
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.")
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If
@@ -435,7 +435,7 @@ Public Class 스크립_프리뷰_폼
     Private Sub 이미지스샷_버튼_Click(sender As System.Object, e As System.EventArgs) Handles 이미지스샷_버튼.Click
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.")
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If
@@ -1292,7 +1292,7 @@ Public Class 스크립_프리뷰_폼
     Public Sub 마우스클릭_루틴()
         If C_기기연결 = False Then
             MsgBox("연결된 디바이스가 없습니다.")
-            If C_접속_폼.Visible = False Then C_접속_폼.Show(Me)
+            If C_접속_폼.Visible = False Then C_접속_폼.Show(기본메인_폼)
             C_접속_폼.Location = New Point(기본메인_폼.Left + 8, 기본메인_폼.Top + 88)
             Exit Sub
         End If

@@ -443,10 +443,10 @@ Public Class 스크립_이미지필터_폼
         ' Skips painting while 미리보기_크기조절 is part way through setting the box bounds.
         If 크기변경중 = True Then Exit Sub
         e.Graphics.PageUnit = 기본단위
-        ' PageScale makes one bitmap pixel one drawing unit. The image and the 1×1 mask cells then
-        ' line up at any zoom.
+        ' The scale makes one bitmap pixel one drawing unit (libgdiplus ignores PageScale). The
+        ' image and the 1×1 mask cells then line up at any zoom.
         Try
-            e.Graphics.PageScale = (기본스케일) \ 1
+            e.Graphics.ScaleTransform(기본스케일, 기본스케일)
         Catch ex As Exception
         End Try
 
@@ -499,7 +499,7 @@ Public Class 스크립_이미지필터_폼
                 Try
                     ' The cursor outline is drawn in control pixels, because 현재포인트 comes straight
                     ' from the mouse event.
-                    e.Graphics.PageScale = 1
+                    e.Graphics.ResetTransform()
 
                     ' Half the brush width in screen pixels. With brush 1 and scale 4, (3 × 4) \ 2
                     ' = 6, so the outline is 12px, covering 3 cells.

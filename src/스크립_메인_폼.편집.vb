@@ -167,6 +167,14 @@ Partial Public Class 스크립_메인_폼
         End Select
     End Sub
 
+    ''' <summary>
+    ''' F4 stops a run from KeyDown too: keys that reach the form while the run waits in 셋_대기 raise
+    ''' no PreviewKeyDown under Mono.
+    ''' </summary>
+    Private Sub 포커스_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 포커스.KeyDown
+        If e.KeyData = Keys.F4 Then C_스크립_메인_폼.스크립_테스트_스톱_버튼_루틴()
+    End Sub
+
     Private Sub 선택_이동(ByVal 노드 As C_TREENode)
         If 노드 Is Nothing Then Exit Sub
         키다운중 = 1

@@ -138,6 +138,12 @@ Public Class DeviceStepTests
                       Assert.Empty(입력들())
                       Assert.True(C_접속_폼.Visible)
                       Assert.Contains("연결된 디바이스가 없습니다.", UI.메시지들)
+                      ' Shown again with another owner, Mono leaves the window unmapped.
+                      C_접속_폼.Hide()
+                      폼.IMD_미리보기창.PerformClick()
+                      누르기(C_스크립_프리뷰_폼.이미지스샷_버튼)
+                      Assert.True(C_접속_폼.Visible)
+                      Assert.Same(폼, C_접속_폼.Owner)
                   Finally
                       C_기기연결 = True
                       C_접속_폼.Hide()

@@ -227,6 +227,14 @@ Public Class RunnerTests
                   Assert.Equal("2", 값("A"))
                   Assert.Equal(0, C_스크립_실행_폼.C_작동중)
                   Assert.True(폼.ICD_테스트_시작_버튼.Visible)
+
+                  ' From the menu the run starts after the click; F4 comes as the waits hand on a key.
+                  나중에(300, Sub() GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C_스크립_메인_폼.포커스, {Message.Create(C_스크립_메인_폼.포커스.Handle, &H100, New IntPtr(Keys.F4), IntPtr.Zero)}))
+                  시계.Restart()
+                  폼.IMD_테스트_시작.PerformClick()
+                  UI.기다리기(Function() 값("A") = "3" AndAlso C_스크립_실행_폼.C_작동중 = 0)
+                  Assert.True(시계.ElapsedMilliseconds < 5000, 시계.ElapsedMilliseconds.ToString)
+                  Assert.Equal("1", 값("B"))
               End Sub)
     End Sub
 End Class

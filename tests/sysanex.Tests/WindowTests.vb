@@ -213,6 +213,38 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub 필터창의_색상_피커는_누른_곳에_그려진_색을_담는다()
+        Dim 폼 = 새스크립트()
+        UI.실행(Sub()
+                  Dim 그림 As New Bitmap(20, 10)
+                  Using 펜 = Graphics.FromImage(그림)
+                      펜.Clear(Color.Red)
+                      펜.FillRectangle(Brushes.Blue, 10, 0, 10, 10)
+                  End Using
+                  Dim 항목 As New L_TREENode("그림", "그림") With {.IMG = 그림, .IMG2 = 그림, .XYWH = New Rectangle(0, 0, 20, 10)}
+                  C_스크립.이미지변수.Nodes(0).Nodes.Add(항목)
+                  폼.IMD_이미지목록창.PerformClick()
+                  Dim 상자 = C_스크립_이미지박스_폼
+                  상자.셋_뉴폼로드()
+                  상자.이미지리스트_트리.SelectedNode = 항목
+                  누르기(상자.S_배열_이미지_색상_피커)
+                  Dim 박스 = C_스크립_이미지필터_폼.필터_미리보기_박스
+                  Dim 화면 As New Bitmap(박스.Width, 박스.Height)
+                  Using 펜 = Graphics.FromImage(화면)
+                      호출(박스, "OnPaint", New PaintEventArgs(펜, New Rectangle(Point.Empty, 박스.Size)))
+                  End Using
+                  Dim 점 As New Point(박스.Width * 3 \ 4, 박스.Height \ 2)
+                  호출(박스, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 점.X, 점.Y, 0))
+                  호출(박스, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 점.X, 점.Y, 0))
+                  누르기(C_스크립_이미지필터_폼.필터_도구_적용_버튼)
+                  Dim 색 = 화면.GetPixel(점.X, 점.Y)
+                  Assert.Equal(색.R & ":" & 색.G & ":" & 색.B, 항목.EFF_7)
+                  Assert.Equal("0:0:255", 항목.EFF_7)
+                  상자.Hide()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 도움말_버튼마다_도움말창이_그_그림을_보인다()
         Dim 폼 = 새스크립트()
         UI.실행(Sub()
