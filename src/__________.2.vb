@@ -116,6 +116,15 @@ Public Class 스크립_게임설정_폼
 
         C_스크립.스크립앱체크횟수 = S스크립_앱체크_라벨.Text
 
+        ' Value 2 means the user answered Yes twice in the resolution prompt. All coordinates in
+        ' the script tree and both variable trees are rescaled here, while 스크립해상도 still holds the
+        ' old resolution.
+        If 스케일변경값 = 2 Then
+            셋_스케일좌표_일괄변경(C_스크립.스크립트리)
+            셋_스케일좌표_일괄변경(C_스크립.좌표변수)
+            셋_스케일좌표_일괄변경(C_스크립.이미지변수)
+        End If
+
         Dim s As String = S스크립_해상도_라벨.Text
 
         ' A text without "×" makes Split(...)(1) throw. The fallback then reads the last 4
@@ -143,15 +152,6 @@ Public Class 스크립_게임설정_폼
 
 
 
-
-        ' Value 2 means the user answered Yes twice in the resolution prompt. All coordinates in
-        ' the script tree and both variable trees are rescaled here, while 스크립해상도 still holds the
-        ' old resolution.
-        If 스케일변경값 = 2 Then
-            셋_스케일좌표_일괄변경(C_스크립.스크립트리)
-            셋_스케일좌표_일괄변경(C_스크립.좌표변수)
-            셋_스케일좌표_일괄변경(C_스크립.이미지변수)
-        End If
 
         ' Both 1 (No) and 2 adopt the device resolution, so the factors below become 1.0. With 1
         ' the stored coordinates stay untouched.

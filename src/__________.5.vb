@@ -279,11 +279,10 @@ Module 스크립_클래스_모듈
                 스크립채팅방이름 = SR.ReadLine
                 ' A room name shorter than four characters after trimming turns chat off.
                 If Trim(스크립채팅방이름).Length < 4 Then 스크립채팅 = 0
-                ' This writes the module-level C_스크립, not this instance, even when another
-                ' C_MACRO_SET is loading. Counts of 1 to 4 are raised to 5; 0 and negatives pass
-                ' unchanged.
-                C_스크립.스크립앱체크횟수 = Val(SR.ReadLine)
-                If C_스크립.스크립앱체크횟수 > 0 And C_스크립.스크립앱체크횟수 < 5 Then C_스크립.스크립앱체크횟수 = 5
+                ' The count goes to the script being read, so an imported script leaves the open
+                ' one's alone. Counts of 1 to 4 are raised to 5; 0 and negatives pass unchanged.
+                스크립앱체크횟수 = Val(SR.ReadLine)
+                If 스크립앱체크횟수 > 0 And 스크립앱체크횟수 < 5 Then 스크립앱체크횟수 = 5
                 Dim 버전 As String = SR.ReadLine
                 If 버전 = "3" Or 버전 = "4" Or 버전 = "5" Then 버전 = "1.5이전"
                 ' Reading stops at the first blank line or at end of file, where ReadLine gives

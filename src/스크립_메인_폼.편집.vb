@@ -133,11 +133,10 @@ Partial Public Class 스크립_메인_폼
 
     ''' <summary>
     ''' Carries out the shortcuts that the menus and tooltips name, through the routines that their
-    ''' items and buttons call; Insert and Delete alone insert and delete a step. Start, stop and one
-    ''' step act on the main editor as the 테스트 menu does. Arrow keys would move the focus away from
-    ''' the hidden 포커스 button, so they are taken as input; a plain arrow walks the selection (up and
-    ''' down to the sibling, left to the parent, right to the next step), and while it is held
-    ''' 키다운중 keeps the property form from following.
+    ''' items and buttons call. Start, stop and one step act on the main editor as the 테스트 menu
+    ''' does. Arrow keys would move the focus away from the hidden 포커스 button, so they are taken as
+    ''' input; a plain arrow walks the selection (up and down to the sibling, left to the parent,
+    ''' right to the next step), and while it is held 키다운중 keeps the property form from following.
     ''' </summary>
     Private Sub 포커스_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles 포커스.PreviewKeyDown
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.IsInputKey = True
@@ -156,8 +155,7 @@ Partial Public Class 스크립_메인_폼
             Case Keys.Control Or Keys.F : S스크립_찾기_루틴()
             Case Keys.Control Or Keys.Insert : S스크립_하위추가_버튼_루틴()
             Case Keys.Shift Or Keys.Insert : S스크립_분기점추가_버튼_루틴()
-            Case Keys.Insert : S스크립_하위삽입_버튼_루틴()
-            Case Keys.Delete, Keys.Control Or Keys.Delete : S스크립_삭제_루틴()
+            Case Keys.Control Or Keys.Delete : S스크립_삭제_루틴()
             Case Keys.Control Or Keys.Shift Or Keys.Delete : S스크립_전체삭제_루틴()
             Case Keys.Control Or Keys.Up : S스크립_위로이동_루틴()
             Case Keys.Control Or Keys.Down : S스크립_아래로이동_루틴()

@@ -178,6 +178,8 @@ Public Class WindowTests
         UI.실행(Sub()
                   DeviceTests.연결(폼)
                   CType(C_스크립.좌표변수.Nodes(0), L_TREENode).XYXY = New Rectangle(100, 200, 0, 0)
+                  Dim 가운데 As New L_TREENode("가운데", "가운데") With {.XYXY = New Rectangle(500, 300, 500, 300), .XYDEF = 5}
+                  C_스크립.좌표변수.Nodes.Add(가운데)
                   폼.IMD_게임설정창.PerformClick()
                   Dim 설정 = C_스크립_게임설정_폼
                   설정.S스크립_게임명_라벨.Text = "My Game"
@@ -197,6 +199,7 @@ Public Class WindowTests
                   누르기(설정.S_게임설정_적용_버튼)
                   Assert.Equal({"My_Game", "MG", "0", "9", "1280,720", "640,360"}, {C_스크립.게임명, C_스크립.게임이니셜, CStr(C_스크립.스크립비율), CStr(C_스크립.스크립기준좌표), C_스크립.스크립해상도.X & "," & C_스크립.스크립해상도.Y, C_스크립.스크립시작아이콘.X & "," & C_스크립.스크립시작아이콘.Y})
                   Assert.Equal(New Rectangle(160, 300, 0, 0), CType(C_스크립.좌표변수.Nodes(0), L_TREENode).XYXY)
+                  Assert.Equal(New Rectangle(800, 450, 800, 450), 가운데.XYXY)
                   Dim 표지 = Path.Combine(C_실행경로, "SCRIPT", "WindowTests_MG_MAIN.PNG")
                   File.Delete(표지.Replace("_MAIN.PNG", ".ST1"))
                   File.Delete(표지)
