@@ -122,28 +122,60 @@ Public Class ImageStepTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Cells of 160×150 from (160, 150) on the device, three in a row; duplicates excluded, three to
+    ''' pick, one drag left by half the grid, and the count compared with group 목표 (2) by &gt;=.
+    ''' Each pick answers the dialog 확인창 at its click point and taps 세컨's image found in its area;
+    ''' where the group's own 중복 image shows, the keep area is tapped instead and the pick not counted.
+    ''' </summary>
     <Fact>
-    Public Sub 멀티스샷은_격자의_칸마다_그룹의_그림들을_찾아_정한_갯수만큼_누른다()
+    Public Sub 멀티스샷은_칸마다_메인_그림을_골라_누르고_대화창_중복_세컨을_처리하고_끌어_넘기며_고른_수를_비교한다()
         Dim 폼 = UI.메인()
-        Dim 물건 = 잡음(32, 24)
+        Dim 가 = 잡음(40, 30)
+        Dim 나 = 잡음(30, 40)
+        Dim 대화 = 잡음(50, 20)
+        Dim 중복 = 잡음(36, 28)
+        Dim 세컨 = 잡음(44, 22)
         UI.실행(Sub()
-                  RunnerTests.새스크립트({"없음"})
-                  ' The group's second image is the top-left corner of the first, at the same place.
-                  Dim 그룹 = 그림항목(C_스크립.이미지변수, "물건들", 물건, Rectangle.Empty)
-                  그림항목(그룹, "물건", 물건, New Rectangle(0, 0, 32, 24))
-                  그림항목(그룹, "귀퉁이", 물건.Clone(New Rectangle(0, 0, 16, 12), 물건.PixelFormat), New Rectangle(0, 0, 16, 12))
-                  Dim 멀티 = RunnerTests.단계(RunnerTests.서브("시작서브"), "고르기", "멀티스샷", "물건들", "_이용안함_")
-                  멀티.XYXY = New Rectangle(500, 300, 200, 40)
-                  멀티.OPT1 = "4-1-0-0"
-                  멀티.ETC3 = "2"
-                  RunnerTests.단계(멀티, "골랐음", "서브")
-                  RunnerTests.단계(멀티, "못골랐음", "카운터", "없음", "", "카운트")
+                  RunnerTests.새스크립트({"일치", "불일치", "목표"})
+                  C_스크립.배열검색2노드_루틴("목표", "0", 0).VALUE = "2"
+                  Dim 메인 = 그림항목(C_스크립.이미지변수, "물건들", 가, Rectangle.Empty)
+                  그림항목(메인, "가", 가, New Rectangle(0, 0, 40, 30))
+                  그림항목(메인, "나", 나, New Rectangle(0, 0, 30, 40))
+                  Dim 팝업 = 그림항목(C_스크립.이미지변수, "팝업", 중복, New Rectangle(600, 300, 36, 28))
+                  팝업.XYXY = New Rectangle(600, 400, 700, 450)
+                  그림항목(팝업, "확인창", 대화, New Rectangle(500, 40, 50, 20)).XYXY = New Rectangle(510, 50, 0, 0)
+                  Dim 확인 = 그림항목(C_스크립.이미지변수, "확인", 세컨, Rectangle.Empty)
+                  확인.XYXY = New Rectangle(100, 350, 300, 450)
+                  그림항목(확인, "확인단추", 세컨, New Rectangle(0, 0, 44, 22)).XYXY = New Rectangle(10, 10, 0, 0)
+                  Dim 멀티 = RunnerTests.단계(RunnerTests.서브("시작서브"), "고르기", "멀티스샷", "물건들", "확인", ">=", "목표")
+                  멀티.XYXY = New Rectangle(100, 100, 100, 100)
+                  멀티.OPT1 = "3-1-0-1"
+                  멀티.OPT2 = "0-4"
+                  멀티.OPT3 = "팝업"
+                  멀티.ETC1 = "1"
+                  멀티.ETC2 = "1-50"
+                  멀티.ETC3 = "3"
+                  RunnerTests.단계(멀티, "골랐음", "카운터", "일치", "", "카운트")
+                  RunnerTests.단계(멀티, "모자람", "카운터", "불일치", "", "카운트")
                   불러오기(폼)
-                  ' Cells of 80×60 from (800, 450); the picture lies in the second, third and fourth.
-                  화면((물건, New Point(890, 460)), (물건, New Point(975, 470)), (물건, New Point(1050, 480)))
-                  C_스크립_메인_폼.스크립_테스트_버튼_루틴()
-                  Assert.Equal({"input tap 906 472", "input tap 991 482"}, 마지막입력(2))
-                  Assert.Equal("", RunnerTests.값("없음"))
+                  Dim 로그 = Path.Combine(C_실행경로, "adb", "input.log")
+                  Dim 돌리기 = Function() As String()
+                                 Dim 앞 = File.ReadAllLines(로그).Length
+                                 C_스크립_메인_폼.스크립_테스트_버튼_루틴()
+                                 Dim 입력 = File.ReadAllLines(로그).Skip(앞).ToArray()
+                                 Assert.Equal("DispatchPointer(0, 0, 0, 400, 225, 0, 0, 0, 0, 0, 0, 0)", 입력(입력.Length - 29))
+                                 Assert.Equal("DispatchPointer(0, 0, 1, 160, 225, 0, 0, 0, 0, 0, 0, 0)", 입력.Last())
+                                 Return 입력.Take(입력.Length - 29).ToArray()
+                             End Function
+                  화면((가, New Point(200, 200)), (가, New Point(350, 180)), (나, New Point(520, 220)), (대화, New Point(800, 60)), (세컨, New Point(300, 600)))
+                  Assert.Equal({"input tap 220 215", "input tap 816 75", "input tap 316 615", "input tap 535 240", "input tap 816 75", "input tap 316 615"}, 돌리기())
+                  Assert.Equal({"1", ""}, {RunnerTests.값("일치"), RunnerTests.값("불일치")})
+                  화면((가, New Point(200, 200)), (나, New Point(520, 220)), (대화, New Point(800, 60)), (중복, New Point(960, 450)))
+                  Assert.Equal({"input tap 220 215", "input tap 816 75", "input tap 1040 637", "input tap 535 240", "input tap 816 75", "input tap 1040 637"}, 돌리기())
+                  화면()
+                  Assert.Empty(돌리기())
+                  Assert.Equal({"1", "2"}, {RunnerTests.값("일치"), RunnerTests.값("불일치")})
               End Sub)
     End Sub
 End Class
