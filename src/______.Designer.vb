@@ -86,7 +86,7 @@ Partial Class 옵션_컨트롤
         Me.값_컨트롤.ForeColor = System.Drawing.Color.White
         Me.값_컨트롤.Location = New System.Drawing.Point(176, 6)
         Me.값_컨트롤.Name = "값_컨트롤"
-        Me.값_컨트롤.Size = New System.Drawing.Size(42, 12)
+        Me.값_컨트롤.Size = New System.Drawing.Size(42, 14)
         Me.값_컨트롤.TabIndex = 5
         Me.값_컨트롤.Visible = False
         '

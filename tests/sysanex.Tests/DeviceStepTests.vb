@@ -150,4 +150,38 @@ Public Class DeviceStepTests
                   End Try
               End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A 전투 of 4 s with skill sub 1 (a tap at 160,150) while timer 4 (1 s) calls a sub that taps at
+    ''' 480,150 and timer 1 (0.5 s) one that taps at 640,150: the skill goes on after each timer 4
+    ''' sub, timer 1 waits until the battle has ended, and the panel's 값표시 draws the count.
+    ''' </summary>
+    <Fact>
+    Public Sub 전투는_타이머4_서브_뒤에도_스킬을_쓰고_타이머1은_전투가_끝나야_부르며_값표시는_값을_그린다()
+        UI.실행(Sub()
+                  Dim 노드 = 시작서브()
+                  For Each 서브 In {("스킬1", "스킬서브", 100), ("타이머4서브", "일반서브", 300), ("타이머1서브", "일반서브", 400)}
+                      Dim 새서브 As New C_TREENode(서브.Item1, 서브.Item1, "서브", 서브.Item2)
+                      C_스크립.스크립트리.Nodes.Add(새서브)
+                      단계(새서브, "클릭", "_지정_").XYXY = New Rectangle(서브.Item3, 100, 0, 0)
+                  Next
+                  그룹("스킬번호", "1")
+                  그룹("횟수", "")
+                  노드 = 단계(단계(노드, "셋타임", "타이머4서브", "1", "타이머4"), "셋타임", "타이머1서브", "0.5", "타이머1")
+                  단계(단계(노드, "전투", "스킬번호", "4"), "카운터", "횟수", "", "카운트")
+                  Dim 값표시 As New 옵션_컨트롤 With {.타입 = 3, .연동변수 = "횟수"}
+                  C_스크립.컨트롤변수.Add(값표시)
+                  Dim 입력 = 입력들().ToList()
+                  Dim 스킬 = Enumerable.Range(0, 입력.Count).Where(Function(i) 입력(i) = 누름(0, 160, 150)).ToList()
+                  Assert.True(스킬.Count >= 4, 스킬.Count.ToString)
+                  Assert.InRange(입력.IndexOf("input tap 480 150"), 0, 스킬.Last())
+                  Assert.InRange(입력.IndexOf("input tap 640 150"), 스킬.Last(), 입력.Count)
+                  Assert.Equal("1", 값표시.값_컨트롤.Text)
+                  Dim 그림 As New Bitmap(값표시.값_컨트롤.Width, 값표시.값_컨트롤.Height)
+                  Using 펜 = Graphics.FromImage(그림)
+                      호출(값표시.값_컨트롤, "OnPaint", New PaintEventArgs(펜, 값표시.값_컨트롤.ClientRectangle))
+                  End Using
+                  Assert.Contains(Enumerable.Range(0, 그림.Width * 그림.Height).Select(Function(i) 그림.GetPixel(i Mod 그림.Width, i \ 그림.Width)), Function(색) 색.A > 0)
+              End Sub)
+    End Sub
 End Class
