@@ -38,10 +38,10 @@ Public Class DeviceStepTests
     End Function
 
     ''' <summary>Runs 시작 and returns the inputs that the device received meanwhile.</summary>
-    Private Function 입력들() As String()
+    Friend Shared Function 입력들() As String()
         Dim 파일 = Path.Combine(C_실행경로, "adb", "input.log")
         Dim 앞 = If(File.Exists(파일), File.ReadAllLines(파일).Length, 0)
-        폼.ICD_테스트_시작_버튼.PerformClick()
+        My.MyProject.Forms.기본메인_폼.ICD_테스트_시작_버튼.PerformClick()
         Assert.Equal(0, C_스크립_실행_폼.C_작동중)
         Return If(File.Exists(파일), File.ReadAllLines(파일).Skip(앞).ToArray(), {})
     End Function

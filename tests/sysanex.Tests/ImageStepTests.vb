@@ -159,11 +159,8 @@ Public Class ImageStepTests
                   RunnerTests.단계(멀티, "골랐음", "카운터", "일치", "", "카운트")
                   RunnerTests.단계(멀티, "모자람", "카운터", "불일치", "", "카운트")
                   불러오기(폼)
-                  Dim 로그 = Path.Combine(C_실행경로, "adb", "input.log")
                   Dim 돌리기 = Function() As String()
-                                 Dim 앞 = File.ReadAllLines(로그).Length
-                                 C_스크립_메인_폼.스크립_테스트_버튼_루틴()
-                                 Dim 입력 = File.ReadAllLines(로그).Skip(앞).ToArray()
+                                 Dim 입력 = DeviceStepTests.입력들()
                                  Assert.Equal("DispatchPointer(0, 0, 0, 400, 225, 0, 0, 0, 0, 0, 0, 0)", 입력(입력.Length - 29))
                                  Assert.Equal("DispatchPointer(0, 0, 1, 160, 225, 0, 0, 0, 0, 0, 0, 0)", 입력.Last())
                                  Return 입력.Take(입력.Length - 29).ToArray()
