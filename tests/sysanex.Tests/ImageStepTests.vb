@@ -173,6 +173,19 @@ Public Class ImageStepTests
                   화면()
                   Assert.Empty(돌리기())
                   Assert.Equal({"1", "2"}, {RunnerTests.값("일치"), RunnerTests.값("불일치")})
+                  ' Re-captured in the 멀티스샷 panel, unsaved: 가 becomes the larger 다 and the duplicate window 겹침.
+                  Dim 다 = 잡음(48, 36), 겹침 = 잡음(40, 32)
+                  화면((다, New Point(320, 300)), (겹침, New Point(960, 450)))
+                  Dim 프리뷰 = DeviceTests.실시간_스크린샷(폼), 판 = C_속성_멀티스샷_폼
+                  C_스크립_메인_폼.TreeView4.SelectedNode = RunnerTests.서브("시작서브").Nodes("고르기")
+                  누르기(판.멀티배열_메인_버튼)
+                  판.멀티배열_이미지그룹_리스트.SelectedIndex = 1
+                  프리뷰.마우스클릭좌표 = New Rectangle(200, 200, 48, 36)
+                  누르기(판.멀티배열_그룹이미지_스포이드)
+                  프리뷰.마우스클릭좌표 = New Rectangle(600, 300, 40, 32)
+                  누르기(판.멀티배열_중복이미지_스포이드)
+                  화면((다, New Point(200, 200)), (나, New Point(520, 220)), (대화, New Point(800, 60)), (겹침, New Point(960, 450)))
+                  Assert.Equal({"input tap 224 218", "input tap 816 75", "input tap 1040 637", "input tap 535 240", "input tap 816 75", "input tap 1040 637"}, 돌리기())
               End Sub)
     End Sub
 End Class
