@@ -114,6 +114,9 @@ Partial Public Class 스크립_메인_폼
         If 노드.Nodes.Count > 0 Then
             For i As Integer = 0 To 노드.Nodes.Count - 1
                 클릭_이동노드_가져오기 = 클릭_이동노드_가져오기(x, Y, 노드.Nodes(i))
+                If 클릭_이동노드_가져오기 = True Then
+                    Return True
+                End If
             Next i
         End If
         Return False
@@ -181,6 +184,9 @@ Partial Public Class 스크립_메인_폼
             If 노드.Nodes.Count > 0 Then
                 For i As Integer = 0 To 노드.Nodes.Count - 1
                     클릭_지정노드_가져오기 = 클릭_지정노드_가져오기(x, Y, 노드.Nodes(i))
+                    If 클릭_지정노드_가져오기 = True Then
+                        Return True
+                    End If
                 Next i
             End If
             Return False
@@ -202,8 +208,9 @@ Partial Public Class 스크립_메인_폼
                 For i As Integer = 0 To 노드.Nodes.Count - 1
                     마우스무브_노드_가져오기 = 마우스무브_노드_가져오기(x, Y, 노드.Nodes(i))
                     If 노드.V위치.Y - 스크롤바_수직_컨트롤.Value > -50 And 노드.V위치.Y - 스크롤바_수직_컨트롤.Value < Me.Height + 50 Then
-                        마우스무브_노드_가져오기 = False
-                        Exit For
+                        If 마우스무브_노드_가져오기 = True Then
+                            Return True
+                        End If
                     Else
                         If 마우스무브_노드_가져오기 = True Then
                             Return True
@@ -298,7 +305,13 @@ Partial Public Class 스크립_메인_폼
             Return True
         Else
             가상라인노드 = V_루트노드
-            지역검색노드 = C_스크립.스크립트리.Nodes.Find(이름, True)(0)
+            Dim 지역찾은노드 As TreeNode() = C_스크립.스크립트리.Nodes.Find(이름, True)
+            If 지역찾은노드.Length = 0 Then
+                가상라인 = New Rectangle(0, 0, 0, 0)
+                Me.픽쳐박스.Refresh()
+                Return False
+            End If
+            지역검색노드 = 지역찾은노드(0)
             Try
                 가상라인노드 = 지역검색노드
                 가상라인 = New Rectangle(가상라인노드.V위치.X, 가상라인노드.V위치.Y, V_선택노드.V위치.X, V_선택노드.V위치.Y)
