@@ -298,7 +298,8 @@ Partial Public Class 스크립_메인_폼
         Catch ex As Exception
             Dim val As Integer = 노드탑 - 픽쳐박스.Height
             If val < 0 Then val = 0
-            스크롤바_수직_컨트롤.Value = val + 스크롤바_수직_컨트롤.LargeChange + 300
+            스크롤바_수직_컨트롤.Value = Min(스크롤바_수직_컨트롤.Value, val + 스크롤바_수직_컨트롤.LargeChange + 300)
+            스크롤바_수직_컨트롤.Maximum = val + 스크롤바_수직_컨트롤.LargeChange + 300
         End Try
         Try
             Dim val As Integer = 노드폭 - 픽쳐박스.Width
@@ -307,7 +308,8 @@ Partial Public Class 스크립_메인_폼
         Catch ex As Exception
             Dim val As Integer = 노드폭 - 픽쳐박스.Width
             If val < 0 Then val = 0
-            스크롤바_수평_컨트롤.Value = val + 스크롤바_수평_컨트롤.LargeChange + 300
+            스크롤바_수평_컨트롤.Value = Min(스크롤바_수평_컨트롤.Value, val + 스크롤바_수평_컨트롤.LargeChange + 300)
+            스크롤바_수평_컨트롤.Maximum = val + 스크롤바_수평_컨트롤.LargeChange + 300
         End Try
     End Sub
 
