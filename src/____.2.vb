@@ -137,6 +137,9 @@ Public Class 접속_폼
     End Sub
     Private Sub 기본폰포트_버튼_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles 기본폰포트_버튼.MouseClick
         ' The port button starts its job at once, with no confirmation panel.
+        While Me.접속용_백그라운드.IsBusy = True
+            기본모듈.Delay2_밀리초(100)
+        End While
         ADB접속번호 = 2
         접속용_백그라운드_스타트_루틴()
     End Sub
@@ -234,6 +237,9 @@ Public Class 접속_폼
     ''' nothing.
     ''' </summary>
     Private Sub 메세지_처리_루틴()
+        While Me.접속용_백그라운드.IsBusy = True
+            기본모듈.Delay2_밀리초(100)
+        End While
         If Me.메세지_패널.Tag = 1 Then
             My.Application.DoEvents()
             ADB접속번호 = 1
@@ -503,6 +509,9 @@ Public Class 접속_폼
             ElseIf Trim(Me.콘솔창_명령문_텍스트박스.Text) = "" Then
 
             Else
+                While Me.접속용_백그라운드.IsBusy = True
+                    기본모듈.Delay2_밀리초(100)
+                End While
                 Me.ADB콘솔명령문 = Me.콘솔창_명령문_텍스트박스.Text
                 ADB접속번호 = 5
                 접속용_백그라운드_스타트_루틴()
