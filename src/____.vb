@@ -85,6 +85,8 @@ Module 기본모듈
             End If
         Catch ex As Exception
 
+        Finally
+            If 레지키 IsNot Nothing Then 레지키.Close()
         End Try
     End Sub
 
@@ -97,6 +99,8 @@ Module 기본모듈
                 Return 레지키.GetValue(C_창이름 & "_lP")
             Catch ex As Exception
                 Return ""
+            Finally
+                If 레지키 IsNot Nothing Then 레지키.Close()
             End Try
         Else
             Try
@@ -104,6 +108,8 @@ Module 기본모듈
                 Return 레지키.GetValue(C_창이름 & "_SET")
             Catch ex As Exception
                 Return "0"
+            Finally
+                If 레지키 IsNot Nothing Then 레지키.Close()
             End Try
         End If
     End Function
