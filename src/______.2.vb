@@ -446,11 +446,13 @@ Public Class 옵션_컨트롤
             ' A border of 0 suppresses drawing. The bright border shows when hovered or when the
             ' row itself is enabled.
             If 마우스오버 = True Or Me.Enabled = True Then
-                Dim 테두리펜 As New Pen(Color.FromArgb(200, 255, 255, 255))
-                e.Graphics.DrawRectangle(테두리펜, 0, 0, Me.Width - 1, Me.Height - 1)
+                Using 테두리펜 As New Pen(Color.FromArgb(200, 255, 255, 255))
+                    e.Graphics.DrawRectangle(테두리펜, 0, 0, Me.Width - 1, Me.Height - 1)
+                End Using
             Else
-                Dim 테두리펜 As New Pen(Color.FromArgb(80, 77, 64, 79))
-                e.Graphics.DrawRectangle(테두리펜, 0, 0, Me.Width - 1, Me.Height - 1)
+                Using 테두리펜 As New Pen(Color.FromArgb(80, 77, 64, 79))
+                    e.Graphics.DrawRectangle(테두리펜, 0, 0, Me.Width - 1, Me.Height - 1)
+                End Using
             End If
         Catch ex As Exception
 
@@ -479,7 +481,9 @@ Public Class 옵션_컨트롤
         Try
             ' An inactive picture row gets a translucent white wash instead of a border.
             If V_타입 = 5 AndAlso 활성화 = False Then
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(50, 255, 255, 255)), 2, 2, Me.Width - 4, Me.Height - 4)
+                Using 채움브러시 As New SolidBrush(Color.FromArgb(50, 255, 255, 255))
+                    e.Graphics.FillRectangle(채움브러시, 2, 2, Me.Width - 4, Me.Height - 4)
+                End Using
                 Exit Sub
             End If
 
