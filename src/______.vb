@@ -192,7 +192,11 @@ Module 계산기_모듈
                 End If
             ElseIf C_후위값.Item(S) = "%" Then
                 값 = 겟팝()
-                Call 셋푸시(Val(겟팝()) Mod Val(값))
+                If Val(값) = 0 Then
+                    Call 셋푸시(Val(겟팝()) / 1)            '0으로 나눌수없음 그래서 .. 변경됨
+                Else
+                    Call 셋푸시(Val(겟팝()) Mod Val(값))
+                End If
             ElseIf C_후위값.Item(S) = "≒" Then
                 값 = 겟팝()
                 값1 = 겟팝()
@@ -221,8 +225,10 @@ Module 계산기_모듈
                     For T = 2 To Val(값)
                         계산 = 계산 * 값1
                     Next
-                    Call 셋푸시(계산)
+                ElseIf Val(값) <> 1 Then
+                    계산 = Val(값1) ^ Val(값)
                 End If
+                Call 셋푸시(계산)
 
             Else
                 Call 셋푸시(C_후위값.Item(S))
@@ -326,6 +332,8 @@ Module 계산기_모듈
 
         If 이즈_연산자(문자) = False Then
             If 문자.ToString = Val(문자).ToString Then
+            ElseIf IsNumeric(문자) Then
+                문자 = Trim(Str(Val(문자)))
             Else
                 If 문자 = "(" Or 문자 = ")" Then
                     계산식리스트_변수확인 = 문자
@@ -438,6 +446,7 @@ Module 계산기_모듈
 
         Dim TT As String
 
+        If C_계산식리스트.Count = 0 Then C_계산식리스트.Add("")
         Do Until C_계산식리스트.Count = 1
 
             If C_계산식리스트.Item(1) = "&" Or C_계산식리스트.Item(1) = "+" Then
@@ -542,6 +551,7 @@ Module 계산기_모듈
 
         Dim RR As Rectangle
 
+        If C_계산식리스트.Count = 0 Then C_계산식리스트.Add("-999, 0, 0, 0")
         Do Until C_계산식리스트.Count = 1
 
             If C_계산식리스트.Item(1) = "+" Then
