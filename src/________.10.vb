@@ -166,6 +166,8 @@ Partial Public Class 스크립_속성_폼
 
             Catch EX As Exception
                 C_스크립_프리뷰_폼.마우스배열보관 = New Rectangle(0, 0, 0, 0)
+                C_스크립_프리뷰_폼.마우스배열중복 = New Rectangle(0, 0, 0, 0)
+                타깃1 = Nothing
             End Try
 
             ' The list is cleared first, so a failed or childless lookup leaves it empty instead
