@@ -31,8 +31,10 @@ Public Class 스크립_검색_폼
     Private Sub 스크립_검색_폼_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling keeps the form and its results for the next Show, since closing a modeless
         ' form disposes it.
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
 
     End Sub
 
@@ -245,15 +247,14 @@ Public Class 스크립_검색_폼
         Dim 색 As Color
 
         Try
-            Dim 타입폰트 As New Font("돋움", 8)
-            Dim 타입포맷 As New StringFormat
+            Using 타입폰트 As New Font("돋움", 8), 타입포맷 As New StringFormat, 이름폰트 As New Font("돋움", 9)
             Dim i As Integer
             For i = 0 To 검색영역.Count - 1
                 Dim TreeData As New C_TREENode
                 TreeData = 검색리스트(i)
 
                 e.Graphics.FillRectangle(Brushes.AliceBlue, 검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value, 검색영역(i).Width, 검색영역(i).Height)
-                e.Graphics.DrawString(TreeData.Text, New Font("돋움", 9), Brushes.Black, New Rectangle(검색영역(i).X + 18, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value + 6, 검색영역(i).Width - 5, 12))
+                e.Graphics.DrawString(TreeData.Text, 이름폰트, Brushes.Black, New Rectangle(검색영역(i).X + 18, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value + 6, 검색영역(i).Width - 5, 12))
 
                 ' 색 is declared outside the loop, so a TYPE that matches no branch below is
                 ' painted with the previous row's colour.
@@ -338,7 +339,9 @@ Public Class 스크립_검색_폼
                     인식자 = "제어"
                 End If
                 ' The badge is 15 pixels wide, which is why the name text starts at X+18.
-                e.Graphics.FillRectangle(New SolidBrush(색), New Rectangle(검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value, 15, 영역콘트롤높이))
+                Using 배지브러시 As New SolidBrush(색)
+                    e.Graphics.FillRectangle(배지브러시, New Rectangle(검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value, 15, 영역콘트롤높이))
+                End Using
                 e.Graphics.DrawString(인식자, 타입폰트, Brushes.White, New Rectangle(검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value + 7, 14, 12), 타입포맷)
                 If 선택서브 = i Then
                     e.Graphics.DrawRectangle(Pens.Red, 검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value, 검색영역(i).Width, 검색영역(i).Height)
@@ -346,6 +349,7 @@ Public Class 스크립_검색_폼
                     e.Graphics.DrawRectangle(Pens.Blue, 검색영역(i).X, 검색영역(i).Y - 스크롤바_수직_컨트롤.Value, 검색영역(i).Width, 검색영역(i).Height)
                 End If
             Next
+            End Using
         Catch ex As Exception
         End Try
     End Sub
