@@ -106,13 +106,15 @@ Partial Public Class 스크립_메인_폼
             e.Graphics.FillRectangle(Brushes.AliceBlue, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height))
         Else
             If (노드.REMARK = "1") Then
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(141, 154, 166)), New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height))
+                Using 배경브러시 As New SolidBrush(Color.FromArgb(141, 154, 166))
+                    e.Graphics.FillRectangle(배경브러시, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height))
+                End Using
             Else
                 e.Graphics.FillRectangle(Brushes.LightSteelBlue, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height))
             End If
         End If
         Dim C01 As Integer
-        Dim SF As New StringFormat
+        Using SF As New StringFormat
         SF.Alignment = StringAlignment.Near
         SF.LineAlignment = StringAlignment.Center
         If (노드.V위치.Y - 스크롤바_수직_컨트롤.Value > -50 And 노드.V위치.Y - 스크롤바_수직_컨트롤.Value < Me.Height + 50) Then
@@ -123,11 +125,13 @@ Partial Public Class 스크립_메인_폼
                 ' px down. Otherwise the badge is a 15 px column on the left and the text sits 16
                 ' px in, centred in a 14 px line. For a height of 30 the line offset is (30 - 14)
                 ' \ 2 + 3 = 11. Level 0 gets no text in that mode.
+                Using 노드폰트 As New Font("돋움", 폰트크기)
                 If (간격타입 = 0) Then
-                    e.Graphics.DrawString(노드.Text, New Font("돋움", 폰트크기), Brushes.Black, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value + 15, 노드.V위치.Width, 노드.V위치.Height - 15))
+                    e.Graphics.DrawString(노드.Text, 노드폰트, Brushes.Black, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value + 15, 노드.V위치.Width, 노드.V위치.Height - 15))
                 ElseIf 노드.Level > 0 Then
-                    e.Graphics.DrawString(노드.Text, New Font("돋움", 폰트크기), Brushes.Black, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 16, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value + ((노드.V위치.Height - 14) \ 2) + 3, 노드.V위치.Width - 16, 14), SF)
+                    e.Graphics.DrawString(노드.Text, 노드폰트, Brushes.Black, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 16, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value + ((노드.V위치.Height - 14) \ 2) + 3, 노드.V위치.Width - 16, 14), SF)
                 End If
+                End Using
                 Dim CL As Color
                 ' A TYPE that matches no branch leaves CL as Color.Empty, whose alpha is 0. The
                 ' badge fill is then invisible, while the white label is still drawn.
@@ -185,7 +189,7 @@ Partial Public Class 스크립_메인_폼
                 ElseIf (노드.TYPE = 타입리스트(25)) Then
                     CL = Color.DarkRed
                 End If
-                Dim FONT As Font = New Font("돋움", 8)
+                Using FONT As Font = New Font("돋움", 8)
                 Dim STR As String = 노드.TYPE
                 ' The level-based labels are set before the shortening below. The shortening
                 ' matches exact full type names only.
@@ -239,7 +243,9 @@ Partial Public Class 스크립_메인_폼
                 SF.Alignment = StringAlignment.Center
                 If (간격타입 = 0) Then
                     ' The badge width equals the node height, and its height is a fixed 11 px.
-                    e.Graphics.FillRectangle(New SolidBrush(CL), New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Height, 11))
+                    Using 배지브러시 As New SolidBrush(CL)
+                        e.Graphics.FillRectangle(배지브러시, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Height, 11))
+                    End Using
                     ' A 5x5 red flag sits just right of the badge.
                     If (노드.TYPE = 타입리스트(13) And 노드.EXT1 = "리셋") Then
                         e.Graphics.FillRectangle(Brushes.Red, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 노드.V위치.Height, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 5, 5))
@@ -253,15 +259,19 @@ Partial Public Class 스크립_메인_폼
                     ' node.
                     If (노드.Level = 0) Then
                         STR = "M"
-                        e.Graphics.FillRectangle(New SolidBrush(CL), New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Height, 노드.V위치.Height))
+                        Using 배지브러시 As New SolidBrush(CL)
+                            e.Graphics.FillRectangle(배지브러시, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Height, 노드.V위치.Height))
+                        End Using
                         e.Graphics.DrawString(STR, FONT, Brushes.White, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Height, 노드.V위치.Height), SF)
                     Else
-                        e.Graphics.FillRectangle(New SolidBrush(CL), New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 15, 노드.V위치.Height))
+                        Using 배지브러시 As New SolidBrush(CL)
+                            e.Graphics.FillRectangle(배지브러시, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 15, 노드.V위치.Height))
+                        End Using
                         If (노드.TYPE = 타입리스트(13) And 노드.EXT1 = "리셋") Then
                             e.Graphics.FillRectangle(Brushes.Red, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 15, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 5, 5))
                         End If
                         If (노드.TYPE = 타입리스트(12) And 노드.VAL2 = "0") Then
-                            e.Graphics.FillRectangle(Brushes.Red, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 노드.V위치.Height, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 5, 5))
+                            e.Graphics.FillRectangle(Brushes.Red, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value + 15, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 5, 5))
                         End If
                         e.Graphics.DrawString(STR, FONT, Brushes.White, New Rectangle(노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value + ((노드.V위치.Height - 14) \ 2) + 3, 15, 14), SF)
                     End If
@@ -279,7 +289,7 @@ Partial Public Class 스크립_메인_폼
                 ' Val reads the leading number, so an empty or non-numeric BOOKMARK gives 0 and no
                 ' dot. The 7x7 dot sits 8 px inside the bottom-right corner.
                 If (Val(노드.BOOKMARK) <> 0) Then
-                    e.Graphics.FillEllipse(New SolidBrush(Color.DarkOrange), New Rectangle(노드.V위치.X + 노드.V위치.Width - 8 - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y + 노드.V위치.Height - 8 - 스크롤바_수직_컨트롤.Value, 7, 7))
+                    e.Graphics.FillEllipse(Brushes.DarkOrange, New Rectangle(노드.V위치.X + 노드.V위치.Width - 8 - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y + 노드.V위치.Height - 8 - 스크롤바_수직_컨트롤.Value, 7, 7))
                 End If
                 If (노드.Level = 0) Then
                     e.Graphics.DrawRectangle(Pens.DarkGoldenrod, 노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height)
@@ -322,6 +332,7 @@ Partial Public Class 스크립_메인_폼
                     ' Levels 3 and deeper get only an outline, with no collapse toggle.
                     e.Graphics.DrawRectangle(Pens.DarkGreen, 노드.V위치.X - 스크롤바_수평_컨트롤.Value, 노드.V위치.Y - 스크롤바_수직_컨트롤.Value, 노드.V위치.Width, 노드.V위치.Height)
                 End If
+                End Using
             End If
         End If
         If (노드.Nodes.Count > 0) Then
@@ -329,6 +340,7 @@ Partial Public Class 스크립_메인_폼
                 Call 겟노드_페인트(e, 노드.Nodes.Item(C01))
             Next
         End If
+        End Using
         Return True
     End Function
 
