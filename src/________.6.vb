@@ -18,9 +18,10 @@ Partial Public Class 스크립_메인_폼
             '''''' 픽쳐 박스 영역
             Try
                 ' 브러쉬
-                Dim V_브러쉬 As New SolidBrush(Color.FromArgb(50, 146, 159, 173))
-                ' 렉탱글 바로 앞 영역
-                e.Graphics.FillRectangle(V_브러쉬, New Rectangle(((노드크기.Y * 2) + (노드크기.X + 간격크기 / 2) + 20) - 스크롤바_수평_컨트롤.Value, 0, 노드크기.X + 간격크기, 픽쳐박스.Height))
+                Using V_브러쉬 As New SolidBrush(Color.FromArgb(50, 146, 159, 173))
+                    ' 렉탱글 바로 앞 영역
+                    e.Graphics.FillRectangle(V_브러쉬, New Rectangle(((노드크기.Y * 2) + (노드크기.X + 간격크기 / 2) + 20) - 스크롤바_수평_컨트롤.Value, 0, 노드크기.X + 간격크기, 픽쳐박스.Height))
+                End Using
             Catch ex As Exception
 
             End Try
@@ -50,9 +51,10 @@ Partial Public Class 스크립_메인_폼
 
             ' 선택한 노드
             V_그리기_룰렛 = TreeView4.SelectedNode
-            ' If no node is selected, this throws, and the outer Try skips every drawing step
-            ' after it.
-            e.Graphics.DrawRectangle(Pens.Red, V_그리기_룰렛.V위치.X - 스크롤바_수평_컨트롤.Value, V_그리기_룰렛.V위치.Y - 스크롤바_수직_컨트롤.Value, V_그리기_룰렛.V위치.Width, V_그리기_룰렛.V위치.Height)
+            ' If no node is selected, this rectangle is skipped.
+            If V_그리기_룰렛 IsNot Nothing Then
+                e.Graphics.DrawRectangle(Pens.Red, V_그리기_룰렛.V위치.X - 스크롤바_수평_컨트롤.Value, V_그리기_룰렛.V위치.Y - 스크롤바_수직_컨트롤.Value, V_그리기_룰렛.V위치.Width, V_그리기_룰렛.V위치.Height)
+            End If
 
             ' 가상라인좌표
             Try
@@ -65,7 +67,7 @@ Partial Public Class 스크립_메인_폼
             Try
                 ' X only flags that a previous position exists. The marker is drawn at the
                 ' Width/Height point.
-                If V_그리기_룰렛.MOVELINE.X > 0 Then ' '이동전  가로선좌표 표시용 동그라미
+                If V_그리기_룰렛 IsNot Nothing AndAlso V_그리기_룰렛.MOVELINE.X > 0 Then ' '이동전  가로선좌표 표시용 동그라미
                     e.Graphics.FillEllipse(Brushes.DeepPink, V_그리기_룰렛.MOVELINE.Width - 스크롤바_수평_컨트롤.Value - 3, V_그리기_룰렛.MOVELINE.Height - 스크롤바_수직_컨트롤.Value - 3, 7, 7)
                 End If
 
@@ -422,6 +424,11 @@ Partial Public Class 스크립_메인_폼
         ' is appended under it.
         If V_검색노드.Name = V_선택노드.Name Then Exit Sub
         If V_검색노드.Nodes.Count > 0 Then Exit Sub
+        Dim V_상위노드 As C_TREENode = V_검색노드.Parent
+        Do While V_상위노드 IsNot Nothing
+            If V_상위노드.Name = V_선택노드.Name Then Exit Sub
+            V_상위노드 = V_상위노드.Parent
+        Loop
         If MsgBox(V_선택노드.Text & "을(를) " & V_검색노드.Text & "로 이동하시겠습니까",
                   vbYesNo) = vbNo Then Exit Sub
         '이전단계 설정
@@ -590,8 +597,9 @@ Partial Public Class 스크립_메인_폼
         End If
 
         ' 3.저장, 
-        C_스크립.스크립_저장_루틴(파일열기_대화상자.FileName)
-        스크립편집중 = False
+        If C_스크립.스크립_저장_루틴(파일열기_대화상자.FileName) = True Then
+            스크립편집중 = False
+        End If
     End Sub
 
     ' 스크립_다른이름저장_버튼_루틴
@@ -616,10 +624,11 @@ Partial Public Class 스크립_메인_폼
     Public Sub S스크립_불러오기_버튼_루틴()
         ' 수정한 데이터가 있으면 저장하시겠습니까? 
         If 스크립편집중 = True Then
-            ' Yes saves and then continues. No discards the changes. Cancel aborts the load.
+            ' Yes saves and continues only if the save succeeded. No discards the changes. Cancel aborts the load.
             Select Case MsgBox("수정된 데이터가 있습니다. 저장하시겠습니까?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     S스크립_저장하기_버튼_루틴()
+                    If 스크립편집중 = True Then Exit Sub
                 Case MsgBoxResult.Cancel
                     Exit Sub
             End Select
@@ -648,15 +657,15 @@ Partial Public Class 스크립_메인_폼
 
     ' 스크립_임포트_버튼_루틴
     Public Sub S스크립_임포트_버튼_루틴()
-        내부외부상황 = 1
-        좌표스크립_패널.Enabled = False
-        ' Import switches to external mode, disables the coordinate panel and fills the external
-        ' boxes. The undo snapshot and unsaved flag are left as they are.
-        C_스크립_외부좌표변수박스_폼.내부외부상황 = 1
-        C_스크립_외부이미지박스_폼.내부외부상황 = 1
         파일열기_대화상자.InitialDirectory = C_실행경로 & "\SCRIPT\"
         파일열기_대화상자.Filter = "스크립트파일|*.ST1"
         If 파일열기_대화상자.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            내부외부상황 = 1
+            좌표스크립_패널.Enabled = False
+            ' Import switches to external mode, disables the coordinate panel and fills the external
+            ' boxes. The undo snapshot and unsaved flag are left as they are.
+            C_스크립_외부좌표변수박스_폼.내부외부상황 = 1
+            C_스크립_외부이미지박스_폼.내부외부상황 = 1
             스크립트_데이터_불러오기(파일열기_대화상자.FileName)
             C_스크립_외부좌표변수박스_폼.셋_뉴폼로드()
             C_스크립_외부이미지박스_폼.셋_뉴폼로드()
@@ -671,6 +680,7 @@ Partial Public Class 스크립_메인_폼
                                MsgBoxStyle.YesNoCancel) 'vbYes, vbNo, vbCancel
                 Case MsgBoxResult.Yes
                     S스크립_저장하기_버튼_루틴()
+                    If 스크립편집중 = True Then Exit Sub
                 Case MsgBoxResult.Cancel
                     Exit Sub
             End Select

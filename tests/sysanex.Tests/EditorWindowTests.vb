@@ -97,13 +97,19 @@ Public Class EditorWindowTests
         준비()
         UI.실행(Sub()
                   Dim 그림 = C_스크립_메인_폼.픽쳐박스
-                  C_스크립_메인_폼.TreeView4.SelectedNode = 노드("B")
-                  Dim 출발 = 점(노드("B"), 20, 20), 도착 = 점(노드("J"), 20, 20)
+                  Dim 끌기 = Sub(출발단계 As C_TREENode, 도착단계 As C_TREENode)
+                               C_스크립_메인_폼.TreeView4.SelectedNode = 출발단계
+                               Dim 출발 = 점(출발단계, 20, 20), 도착 = 점(도착단계, 20, 20)
+                               For Each 동작 In {("MouseDown", 출발), ("MouseMove", 도착), ("MouseClick", 도착), ("MouseUp", 도착)}
+                                   마우스(그림, 동작.Item1, 동작.Item2)
+                               Next
+                           End Sub
                   UI.메시지들.Clear()
+                  끌기(노드("A"), 노드("B"))
+                  Assert.Empty(UI.메시지들)
+                  Assert.Same(노드("A"), 노드("B").Parent)
                   UI.대답(DialogResult.Yes)
-                  For Each 동작 In {("MouseDown", 출발), ("MouseMove", 도착), ("MouseClick", 도착), ("MouseUp", 도착)}
-                      마우스(그림, 동작.Item1, 동작.Item2)
-                  Next
+                  끌기(노드("B"), 노드("J"))
                   Assert.Equal({"비을(를) 가기로 이동하시겠습니까"}, UI.메시지들)
                   Assert.Same(노드("J"), 노드("B").Parent)
                   Assert.Empty(노드("A").Nodes)
@@ -289,12 +295,19 @@ Public Class EditorWindowTests
         Dim 파일 = Path.Combine(C_실행경로, "SCRIPT", "중복.ST1")
         File.Delete(파일)
         UI.실행(Sub()
+                  UI.대답(파일)
+                  폼.IMD_새이름저장.PerformClick()
+                  File.Delete(파일)
                   C_스크립.스크립트리.Nodes.Add(New C_TREENode("진행서브", "또진행"))
+                  C_스크립_메인_폼.스크립편집중 = True
                   UI.메시지들.Clear()
                   UI.대답(파일)
                   폼.IMD_새이름저장.PerformClick()
                   Assert.Equal({"진행서브 - 중복된 서브명"}, UI.메시지들)
                   Assert.False(File.Exists(파일))
+                  폼.IMD_저장하기.PerformClick()
+                  Assert.Equal(2, UI.메시지들.Count)
+                  Assert.True(C_스크립_메인_폼.스크립편집중)
               End Sub)
     End Sub
 End Class
