@@ -94,9 +94,9 @@ Partial Public Class 스크립_메인_폼
             '혹시 이름이 같으면?
             Dim 원이름 As String = 노드.Name
             ' 카운트 is shared ByRef across the recursion and numbers nodes in pre-order, starting at
-            ' 1 with the pasted root. For example, at 9:05:07 the third node gets "CSCT957_3",
-            ' because the time parts are not zero-padded.
-            Dim 새이름 As String = "CSCT" & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second & "_" & 카운트
+            ' 1 with the pasted root. For example, on 2024-01-02 at 9:05:07.250 the third node gets
+            ' "CSCT20240102090507250_3", because the time parts are zero-padded.
+            Dim 새이름 As String = "CSCT" & DateTime.Now.ToString("yyyyMMddHHmmssfff") & "_" & 카운트
 
             노드.Name = 새이름
             '이동 타입이면 새이름으로 교환
@@ -392,8 +392,9 @@ Partial Public Class 스크립_메인_폼
         ' Closing standard input lets cmd.exe exit, so both ReadToEnd calls can return.
         process.StandardInput.Write(명령 & System.Environment.NewLine)
         process.StandardInput.Close()
+        Dim errorTask As System.Threading.Tasks.Task(Of String) = process.StandardError.ReadToEndAsync()
         Dim outputdata As String = process.StandardOutput.ReadToEnd
-        Dim errordata As String = process.StandardError.ReadToEnd
+        Dim errordata As String = errorTask.Result
 
         Dim result As New StringBuilder
 
