@@ -47,7 +47,7 @@ Partial Public Class 스크립_속성_폼
             S_속성_내용1_콤보.SelectedItem = previous
             ' The previous item may be gone from the list, such as a clip group after switching to
             ' "스샷 저장". Then nothing is selected, so fall back to the first entry.
-            If S_속성_내용1_콤보.SelectedIndex < 0 Then
+            If S_속성_내용1_콤보.SelectedIndex < 0 AndAlso S_속성_내용1_콤보.Items.Count > 0 Then
                 S_속성_내용1_콤보.SelectedIndex = 0
             End If
             If S_속성_구분1_콤보.SelectedItem = "스샷 저장" Then
