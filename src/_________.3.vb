@@ -374,7 +374,7 @@ Public Class 스크립_미니뷰_폼
                 ' With Shift the size is forced square but keeps the sign of the vertical drag.
                 If My.Computer.Keyboard.ShiftKeyDown = True Then
 
-                    If 마우스클릭좌표.Height < 0 Then
+                    If Int(e.Y * 스케일Y) - 마우스클릭좌표.Y < 0 Then
                         마우스클릭좌표.Height = 0 - Math.Abs(마우스클릭좌표.Width)
                     Else
                         마우스클릭좌표.Height = Math.Abs(마우스클릭좌표.Width)
@@ -700,11 +700,13 @@ Public Class 스크립_미니뷰_폼
         ' Stores the pan as a fraction for 셋_리사이즈 to reuse.
         Try
             화면위치.X = (0 - 미리보기_창.Left) / (미리보기_창.Width - 미니뷰_미리보기_배경패널.Width)
+            If Single.IsNaN(화면위치.X) Then 화면위치.X = 0.5
         Catch
             화면위치.X = 0.5
         End Try
         Try
             화면위치.Y = (0 - 미리보기_창.Top) / (미리보기_창.Height - 미니뷰_미리보기_배경패널.Height)
+            If Single.IsNaN(화면위치.Y) Then 화면위치.Y = 0.5
         Catch
             화면위치.Y = 0.5
         End Try
