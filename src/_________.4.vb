@@ -267,7 +267,7 @@ Partial Public Class 스크립_속성_폼
 
         If S_속성_기타_상수_체크.ForeColor = Color.White Then
             ' When switched on, select the first entry if nothing is selected yet.
-            If (S_속성_내용2_콤보.SelectedIndex < 0) Then S_속성_내용2_콤보.SelectedIndex = 0
+            If (S_속성_내용2_콤보.SelectedIndex < 0 AndAlso S_속성_내용2_콤보.Items.Count > 0) Then S_속성_내용2_콤보.SelectedIndex = 0
         End If
     End Sub
 
