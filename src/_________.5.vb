@@ -186,7 +186,7 @@ Partial Public Class 스크립_속성_폼
                     V_선택노드.ETC1 = 임시변수1 & 임시변수2
                     V_선택노드.ETC2 = Str(S_속성_클릭방식_콤보.SelectedIndex)
 
-                    S_속성_구분1_콤보.Items.Add("화면 찾기")
+                    If Not S_속성_구분1_콤보.Items.Contains("화면 찾기") Then S_속성_구분1_콤보.Items.Add("화면 찾기")
 
                     ' The preview is refreshed only when the option selected is "화면 찾기".
                     If V_선택노드.EXT1 = "화면 찾기" Then
@@ -427,12 +427,14 @@ Partial Public Class 스크립_속성_폼
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
-        ' Any exception in the block above is swallowed, and this copy still runs with whatever
-        ' fields were set before the throw. For example, a non-numeric coordinate label leaves the
-        ' node reset but without a new area, and that is what the tree receives.
+        ' Any exception in the block above is reported and leaves the sub, so this copy only runs
+        ' once every field has been set. For example, a non-numeric coordinate label leaves the
+        ' tree node as it was.
         Try
             Dim 셀바인드 As C_TREENode = C_스크립_메인_폼.TreeView4.SelectedNode
 
@@ -446,7 +448,7 @@ Partial Public Class 스크립_속성_폼
 
         End Try
 
-        ' The redraw and the edited flag run on every path except the two early exits.
+        ' The redraw and the edited flag run on every path except the early exits.
         C_스크립_메인_폼.트리_렉트_계산루틴()
         C_스크립_메인_폼.픽쳐박스.Refresh()
         C_스크립_메인_폼.스크립편집중 = True
