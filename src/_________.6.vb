@@ -45,6 +45,7 @@ Public Class 스크립_제어판_폼
     ''' This is the index of the widget to remove on the next paste, with 0 meaning none.
     ''' </summary>
     Private 잘라내기 As Integer = 0
+    Private 잘라내기_컨트롤 As 옵션_컨트롤
 
 
     Public Sub 셋_뉴_폼체인지(Optional ByVal 탭 As Integer = 0)
@@ -271,6 +272,8 @@ Public Class 스크립_제어판_폼
         End If
 
         g.DrawImageUnscaled(buf, 0, 0)
+        bufg.Dispose()
+        buf.Dispose()
 
     End Sub
 
@@ -503,6 +506,12 @@ Public Class 스크립_제어판_폼
         Catch ex As Exception
 
         End Try
+        pen.Dispose()
+        밑줄색(0).Dispose()
+        밑줄색(1).Dispose()
+        밑줄색(2).Dispose()
+        If g IsNot Nothing Then g.Dispose()
+        If buf IsNot Nothing Then buf.Dispose()
 
     End Sub
 
@@ -1209,6 +1218,7 @@ Public Class 스크립_제어판_폼
         ' to 5.
         If V_선택컨트롤번호 <= 0 Then Exit Sub
         잘라내기 = V_선택컨트롤번호
+        잘라내기_컨트롤 = C_스크립.컨트롤변수(V_선택컨트롤번호)
         C_클립보드컨트롤.타입 = C_스크립.컨트롤변수(V_선택컨트롤번호).타입
         C_클립보드컨트롤.라벨 = C_스크립.컨트롤변수(V_선택컨트롤번호).라벨
         C_클립보드컨트롤.기본값 = C_스크립.컨트롤변수(V_선택컨트롤번호).기본값
@@ -1275,20 +1285,21 @@ Public Class 스크립_제어판_폼
             C_스크립.컨트롤변수(colng).셋_오픈컨트롤_셋팅()
             설정_옵션_기본값_계산(C_스크립.컨트롤변수(colng))
             C_스크립.컨트롤변수(colng).Show()
-            ' The paste is appended at the end, so lower indexes are unchanged and 잘라내기 still
-            ' names the cut source. It is cleared afterwards so a second paste only duplicates.
+            ' The cut source is removed by reference, so index shifts since the cut do not
+            ' matter. It is cleared afterwards so a second paste only duplicates.
             If 잘라내기 > 0 Then
                 Try
-                    컨트롤_패널.Controls.Remove(C_스크립.컨트롤변수(잘라내기))
+                    컨트롤_패널.Controls.Remove(잘라내기_컨트롤)
                 Catch ex As Exception
 
                 End Try
                 Try
-                    C_스크립.컨트롤변수.RemoveAt(잘라내기)
+                    C_스크립.컨트롤변수.Remove(잘라내기_컨트롤)
                 Catch ex As Exception
 
                 End Try
                 잘라내기 = 0
+                잘라내기_컨트롤 = Nothing
             End If
             C_스크립_메인_폼.스크립편집중 = True
             전체_비활성화()
