@@ -16,10 +16,12 @@ Public Class 스크립_책갈피_폼
     End Sub
 
     Private Sub 스크립_책갈피_폼_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Cancel the close and hide instead, so the same form instance stays usable and keeps its
-        ' state; a real close would dispose it.
-        e.Cancel = True
-        Me.Hide()
+        ' When the user closes it, cancel the close and hide instead, so the same form instance
+        ' stays usable and keeps its state; a real close would dispose it.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     Private Sub 스크립_책갈피_폼_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
@@ -190,6 +192,7 @@ Public Class 스크립_책갈피_폼
         Try
             Dim 색 As Color
             Dim 폰트 As New Font("돋움", 8)
+            Dim 글자폰트 As New Font("돋움", 9.0!)
             Dim 문자열형식 As StringFormat
             Dim 트리버 As C_TREENode
             문자열형식 = New StringFormat()
@@ -202,12 +205,17 @@ Public Class 스크립_책갈피_폼
                 Else
                     e.Graphics.DrawRectangle(Pens.Blue, 책갈피영역(i).X, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value, 책갈피영역(i).Width, 책갈피영역(i).Height)
                 End If
-                e.Graphics.DrawString(트리버.Text, New Font("돋움", 9.0!), Brushes.Black, New Rectangle(책갈피영역(i).X + 16, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value + 6, 책갈피영역(i).Width - 5, 12))
+                e.Graphics.DrawString(트리버.Text, 글자폰트, Brushes.Black, New Rectangle(책갈피영역(i).X + 16, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value + 6, 책갈피영역(i).Width - 5, 12))
                 Dim 숫자 As String = "B"
                 색 = Color.SlateGray
-                e.Graphics.FillRectangle(New SolidBrush(색), New Rectangle(책갈피영역(i).X, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12))
+                Using 붓 As New SolidBrush(색)
+                    e.Graphics.FillRectangle(붓, New Rectangle(책갈피영역(i).X, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12))
+                End Using
                 e.Graphics.DrawString(숫자.ToString, 폰트, Brushes.White, New Rectangle(책갈피영역(i).X, 책갈피영역(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12), 문자열형식)
             Next
+            폰트.Dispose()
+            글자폰트.Dispose()
+            문자열형식.Dispose()
         Catch x As Exception
 
         End Try
