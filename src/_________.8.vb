@@ -153,8 +153,8 @@ Module 트리뷰_모듈
           EFF_6 = Val(sVal(20))
           EFF_7 = sVal(21)
           EFF_8 = sVal(22)
-          EFF_9 = Val(sVal(22))
-          EFF_10 = Val(sVal(22))
+          EFF_9 = Val(sVal(23))
+          EFF_10 = Val(sVal(24))
         Catch ex As Exception
         End Try
       Catch ex As Exception
@@ -982,6 +982,7 @@ Module 트리뷰_모듈
     ''' </summary>
     Public Function SET_DEVICES_KILL() As Boolean
       If 기기타입 = "" Or 기기타입 = "스마트폰" Or 기기타입 = "정보없음" Then Return True
+      Dim 누적 As Integer = 0
       Do
         Dim 카운트 As Integer = 0
         SET_DEVICES_KILL_PID()
@@ -1088,9 +1089,10 @@ Module 트리뷰_모듈
             Catch
             End Try
           Next
+          누적 += 카운트
           If 카운트 = 0 Then
             Return True
-          ElseIf 카운트 > 10 Then
+          ElseIf 누적 > 10 Then
             Exit Do
           End If
         End If
@@ -1837,9 +1839,9 @@ Module 트리뷰_모듈
         Catch
         End Try
       Next
-      ' Reached when nothing matched or 창이름 was empty. The first process of the list comes back,
-      ' never Nothing, so a caller cannot detect a miss by Nothing.
-      Return PL(0)
+      ' Reached when nothing matched or 창이름 was empty. Nothing comes back, so a caller can detect
+      ' a miss by Nothing.
+      Return Nothing
     End Function
     Public Function 겟_와이파이확인(ByVal 구분 As String) As Integer
       Dim ip_i As Integer = 0
