@@ -69,7 +69,9 @@ Public Class 속성_멀티스샷_폼
                 ElseIf 멀티배열_이미지그룹_리스트.SelectedIndex = 0 Then
                     선택이미지항목 = 선택이미지그룹
                 End If
+                Dim 이전이미지 As Image = 멀티배열_대화창_픽처박스1.Image
                 멀티배열_대화창_픽처박스1.Image = CType(선택이미지항목.IMG.Clone, Bitmap)
+                If 이전이미지 IsNot Nothing Then 이전이미지.Dispose()
 
                 ' Each area uses its own 최근_활성창 code: 10 멀티, 11 메인, 12 세컨, 13 중복이미지, 14 중복닫기, 15
                 ' 보관, 20 image item.
