@@ -250,15 +250,21 @@ Public Class 스크립_게임설정_폼
         OX.Filter = "이미지(JPG,GIF,JPEG,BMP,PNG)|*.gif;*.jpg;*.jpeg;*.bmp;*.png"
         If OX.ShowDialog() = DialogResult.OK Then
             Try
-                Dim FS As New System.IO.FileStream(OX.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                Dim IMG As System.Drawing.Image = System.Drawing.Image.FromStream(FS)
-                FS.Close()
-                ' Every image is stretched into a fixed 600×400 bitmap, whatever its aspect. Any
-                ' failure is swallowed and leaves the previous background.
-                C_스크립.게임비트맵 = New Bitmap(600, 400)
-                System.Drawing.Graphics.FromImage(C_스크립.게임비트맵).DrawImage(IMG.Clone, New Rectangle(0, 0, 600, 400), New Rectangle(0, 0, IMG.Width, IMG.Height), Drawing.GraphicsUnit.Pixel)
-                게임화면_이미지_패널.Image = C_스크립.게임비트맵
-                게임화면_이미지_패널.Refresh()
+                Using FS As New System.IO.FileStream(OX.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                    Using IMG As System.Drawing.Image = System.Drawing.Image.FromStream(FS)
+                        ' Every image is stretched into a fixed 600×400 bitmap, whatever its aspect. Any
+                        ' failure is swallowed and leaves the previous background.
+                        Dim 새비트맵 As New Bitmap(600, 400)
+                        Using 복사본 As System.Drawing.Image = CType(IMG.Clone, System.Drawing.Image)
+                            Using G As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(새비트맵)
+                                G.DrawImage(복사본, New Rectangle(0, 0, 600, 400), New Rectangle(0, 0, IMG.Width, IMG.Height), Drawing.GraphicsUnit.Pixel)
+                            End Using
+                        End Using
+                        C_스크립.게임비트맵 = 새비트맵
+                        게임화면_이미지_패널.Image = C_스크립.게임비트맵
+                        게임화면_이미지_패널.Refresh()
+                    End Using
+                End Using
             Catch ex As Exception
 
             End Try
