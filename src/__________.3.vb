@@ -190,8 +190,7 @@ Public Class 스크립_서브목록_폼
     Private Sub 픽쳐박스_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles 픽쳐박스.Paint
 
         Try
-            Dim fontt As New Font("돋움", 8)
-            Dim stringformat As New StringFormat
+            Using fontt As New Font("돋움", 8), 폰트9 As New Font("돋움", 9), stringformat As New StringFormat
             Dim 색 As Color
             For i As Integer = 0 To 서브리스트.Count() - 1
                 ' 서브리스트 is built from the node count, so 셋_리사이즈 must run again whenever the tree's
@@ -204,7 +203,7 @@ Public Class 스크립_서브목록_폼
                 Else
                     e.Graphics.DrawRectangle(Pens.Blue, 서브리스트(i).X, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value, 서브리스트(i).Width, 서브리스트(i).Height)
                 End If
-                e.Graphics.DrawString(노드.Text, New Font("돋움", 9), Brushes.Black, New Rectangle(서브리스트(i).X + 16, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value + 6, 서브리스트(i).Width - 5, 12))
+                e.Graphics.DrawString(노드.Text, 폰트9, Brushes.Black, New Rectangle(서브리스트(i).X + 16, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value + 6, 서브리스트(i).Width - 5, 12))
                 Dim 종류 As String = ""
                 ' Any kind not listed here is drawn as N in slate gray.
                 If 노드.VAL1 = "스킬서브" Then
@@ -223,10 +222,13 @@ Public Class 스크립_서브목록_폼
                     종류 = "N"
                     색 = Color.SlateGray
                 End If
-                e.Graphics.FillRectangle(New SolidBrush(색), New Rectangle(서브리스트(i).X, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12))
+                Using 브러시 As New SolidBrush(색)
+                    e.Graphics.FillRectangle(브러시, New Rectangle(서브리스트(i).X, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12))
+                End Using
                 e.Graphics.DrawString(종류, fontt, Brushes.White, New Rectangle(서브리스트(i).X, 서브리스트(i).Y - 스크롤바_수직_컨트롤.Value, 12, 12), stringformat)
 
             Next
+            End Using
         Catch ex As Exception
 
         End Try
