@@ -135,7 +135,7 @@ Public Class 스크립_클립보드_폼
 
         End Try
 
-        If 선택클립보드 >= 0 Then
+        If 선택클립보드 >= 0 AndAlso 선택클립보드 < C_클립보드.Count Then
             클립보드_스크립트이름_라벨.Text = C_클립보드(선택클립보드).Text
             클립보드_스크립트하위_라벨.Text = "하위스크립트 수 : " & C_클립보드(선택클립보드).GetNodeCount(True)
             클립보드_스크립트타입_라벨.Text = "스크립트 : " & C_클립보드(선택클립보드).TYPE
