@@ -53,6 +53,10 @@ Public Class 스크립_프리뷰_폼
     Private 스케일X As Single = 1
     Private 스케일Y As Single = 1
 
+    Private 표시글꼴 As New Font("돋움", 9)
+    Private 중복브러시 As New SolidBrush(Color.FromArgb(96, 0, 128, 255))
+    Private 대화브러시 As New SolidBrush(Color.FromArgb(96, 255, 255, 0))
+
     ''' <summary>
     ''' Drag state: 0 idle, 1 moving the form, 2 resizing both ways, 3 width only, 4 height only, -1
     ''' picking or panning inside the preview.
@@ -156,6 +160,8 @@ Public Class 스크립_프리뷰_폼
                 g.DrawImage(미리보기_창.Image, New Rectangle(0, 0, 임시렉.Width, 임시렉.Height), 임시렉, GraphicsUnit.Pixel)
 
                 클릭비트맵 = CType(임시비트.Clone, Bitmap)
+                g.Dispose()
+                임시비트.Dispose()
 
             Catch ex As Exception
 
@@ -340,7 +346,9 @@ Public Class 스크립_프리뷰_폼
 
                 End Try
 
-                미리보기_창.Image = New Bitmap(op.FileName)
+                Using 파일비트 As New Bitmap(op.FileName)
+                    미리보기_창.Image = New Bitmap(파일비트)
+                End Using
 
                 이미지_외부이미지닫기_버튼.Visible = True
                 이미지_외부이미지가져오기_버튼.Tag = "1"
@@ -671,9 +679,9 @@ Public Class 스크립_프리뷰_폼
 
                 마우스클릭좌표.Width = CInt(Int(e.X * 스케일X)) - 마우스클릭좌표.X
 
-                ' Shift makes a square and keeps the current sign of the height.
+                ' Shift makes a square that keeps the sign of the vertical drag.
                 If My.Computer.Keyboard.ShiftKeyDown = True Then
-                    If 마우스클릭좌표.Height < 0 Then
+                    If CInt(Int(e.Y * 스케일Y)) - 마우스클릭좌표.Y < 0 Then
                         마우스클릭좌표.Height = 0 - Math.Abs(마우스클릭좌표.Width)
                     Else
                         마우스클릭좌표.Height = Math.Abs(마우스클릭좌표.Width)
@@ -819,8 +827,8 @@ Public Class 스크립_프리뷰_폼
 
                 e.Graphics.DrawRectangle(Pens.Yellow, 마우스배열좌표.X / 스케일X, 마우스배열좌표.Y / 스케일Y, 마우스배열좌표.Width / 스케일X, 마우스배열좌표.Height / 스케일Y)
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 0)), 마우스배열좌표.X / 스케일X, 마우스배열좌표.Y / 스케일Y - 14, 30, 14)
-                e.Graphics.DrawString("멀티", New Font("돋움", 9), Brushes.Black, New Point(마우스배열좌표.X / 스케일X, 마우스배열좌표.Y / 스케일Y - 12))
+                e.Graphics.FillRectangle(Brushes.Yellow, 마우스배열좌표.X / 스케일X, 마우스배열좌표.Y / 스케일Y - 14, 30, 14)
+                e.Graphics.DrawString("멀티", 표시글꼴, Brushes.Black, New Point(마우스배열좌표.X / 스케일X, 마우스배열좌표.Y / 스케일Y - 12))
 
 
                 ' 메인, 세컨 and 체크 hold their right and bottom edges in Width and Height, so the
@@ -828,30 +836,30 @@ Public Class 스크립_프리뷰_폼
                 ' while a multi area is set.
                 If 마우스배열메인.X > 0 And 마우스배열메인.Y > 0 Then
                     e.Graphics.DrawRectangle(Pens.Yellow, 마우스배열메인.X / 스케일X, 마우스배열메인.Y / 스케일Y, (마우스배열메인.Width - 마우스배열메인.X) / 스케일X, (마우스배열메인.Height - 마우스배열메인.Y) / 스케일Y)
-                    e.Graphics.DrawString("메인", New Font("돋움", 9), Brushes.Red, New Point(마우스배열메인.X / 스케일X, 마우스배열메인.Y / 스케일Y))
+                    e.Graphics.DrawString("메인", 표시글꼴, Brushes.Red, New Point(마우스배열메인.X / 스케일X, 마우스배열메인.Y / 스케일Y))
                 End If
 
                 If 마우스배열서브.X > 0 And 마우스배열서브.Y > 0 Then
                     e.Graphics.DrawRectangle(Pens.Yellow, 마우스배열서브.X / 스케일X, 마우스배열서브.Y / 스케일Y, (마우스배열서브.Width - 마우스배열서브.X) / 스케일X, (마우스배열서브.Height - 마우스배열서브.Y) / 스케일Y)
-                    e.Graphics.DrawString("세컨", New Font("돋움", 9), Brushes.Red, New Point(마우스배열서브.X / 스케일X, 마우스배열서브.Y / 스케일Y))
+                    e.Graphics.DrawString("세컨", 표시글꼴, Brushes.Red, New Point(마우스배열서브.X / 스케일X, 마우스배열서브.Y / 스케일Y))
                 End If
 
                 If 마우스배열보관.X > 0 And 마우스배열보관.Y > 0 Then
                     e.Graphics.DrawRectangle(Pens.Pink, 마우스배열보관.X / 스케일X, 마우스배열보관.Y / 스케일Y, 마우스배열보관.Width / 스케일X - 마우스배열보관.X / 스케일X, 마우스배열보관.Height / 스케일Y - 마우스배열보관.Y / 스케일Y)
-                    e.Graphics.DrawString("체크", New Font("돋움", 9), Brushes.Red, New Point(마우스배열보관.X / 스케일X, 마우스배열보관.Y / 스케일Y))
+                    e.Graphics.DrawString("체크", 표시글꼴, Brushes.Red, New Point(마우스배열보관.X / 스케일X, 마우스배열보관.Y / 스케일Y))
                 End If
 
                 If 마우스배열중복.X > 0 And 마우스배열중복.Y > 0 Then '중복배열체크
-                    e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(96, 0, 128, 255)), 마우스배열중복.X / 스케일X, 마우스배열중복.Y / 스케일Y, 마우스배열중복.Width / 스케일X, 마우스배열중복.Height / 스케일Y)
-                    e.Graphics.DrawString("중복", New Font("돋움", 9), Brushes.Red, New Point(마우스배열중복.X / 스케일X, 마우스배열중복.Y / 스케일Y))
+                    e.Graphics.FillRectangle(중복브러시, 마우스배열중복.X / 스케일X, 마우스배열중복.Y / 스케일Y, 마우스배열중복.Width / 스케일X, 마우스배열중복.Height / 스케일Y)
+                    e.Graphics.DrawString("중복", 표시글꼴, Brushes.Red, New Point(마우스배열중복.X / 스케일X, 마우스배열중복.Y / 스케일Y))
                 End If
 
                 If 마우스배열대화창.Count > 0 Then '대화창용
 
                     For 좌표체크 = 0 To 마우스배열대화창.Count - 1
                         If 마우스배열대화창(좌표체크).X > 0 And 마우스배열대화창(좌표체크).Y > 0 Then '대화배열체크
-                            e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(96, 255, 255, 0)), 마우스배열대화창(좌표체크).X / 스케일X, 마우스배열대화창(좌표체크).Y / 스케일Y, 마우스배열대화창(좌표체크).Width / 스케일X, 마우스배열대화창(좌표체크).Height / 스케일Y)
-                            e.Graphics.DrawString("대화" & Trim(좌표체크 + 1), New Font("돋움", 9), Brushes.Blue, New Point(마우스배열대화창(좌표체크).X / 스케일X, 마우스배열대화창(좌표체크).Y / 스케일Y))
+                            e.Graphics.FillRectangle(대화브러시, 마우스배열대화창(좌표체크).X / 스케일X, 마우스배열대화창(좌표체크).Y / 스케일Y, 마우스배열대화창(좌표체크).Width / 스케일X, 마우스배열대화창(좌표체크).Height / 스케일Y)
+                            e.Graphics.DrawString("대화" & Trim(좌표체크 + 1), 표시글꼴, Brushes.Blue, New Point(마우스배열대화창(좌표체크).X / 스케일X, 마우스배열대화창(좌표체크).Y / 스케일Y))
                         End If
                     Next
                 End If
@@ -1093,13 +1101,13 @@ Public Class 스크립_프리뷰_폼
         End Try
 
         Try
-            화면위치.X = (0 - 미리보기_창.Left) / (미리보기_창.Width - 미리보기_배경패널.Width)
+            화면위치.X = If(미리보기_창.Width <> 미리보기_배경패널.Width, (0 - 미리보기_창.Left) / (미리보기_창.Width - 미리보기_배경패널.Width), 0.5)
         Catch
 
             화면위치.X = 0.5
         End Try
         Try
-            화면위치.Y = (0 - 미리보기_창.Top) / (미리보기_창.Height - 미리보기_배경패널.Height)
+            화면위치.Y = If(미리보기_창.Height <> 미리보기_배경패널.Height, (0 - 미리보기_창.Top) / (미리보기_창.Height - 미리보기_배경패널.Height), 0.5)
         Catch
 
             화면위치.Y = 0.5
