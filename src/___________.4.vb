@@ -2,7 +2,7 @@ Partial Public Class 스크립_이미지박스_폼
     Inherits System.Windows.Forms.Form
 
     Sub 배열_클릭_스포이드()
-        S_배열_이미지_기준좌표2_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
+        S_배열_이미지_기준좌표_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
 
         ' When the preview's horizontal drag direction is nonzero, X1 and X2 swap, so X1 takes
         ' X+Width and X2 takes X; the same applies to Y below.
@@ -94,8 +94,8 @@ Partial Public Class 스크립_이미지박스_폼
         imsItem = 드래그원본노드
         Dim copyItem As L_TREENode
         copyItem = 스크립_클래스_모듈.C_스크립.이미지변수
-        ' A drop on the panel always targets the 이미지변수 node, whatever lies under the cursor.
-        Try : 이미지리스트_트리.SelectedNode = 스크립_클래스_모듈.C_스크립.이미지변수 : Catch ex As Exception : End Try
+        ' A drop on the panel always targets this tree's root, whatever lies under the cursor.
+        Try : 이미지리스트_트리.SelectedNode = V_루트노드 : Catch ex As Exception : End Try
         ' Drop rules: never onto itself, never onto a level-2 node, and a node with children may
         ' only land on a level-0 node.
         If imsItem.NO <> V_선택노드.NO Then
@@ -190,22 +190,42 @@ Partial Public Class 스크립_이미지박스_폼
                 Try
                     Dim copy_Item As New L_TREENode
                     copy_Item = L_클립보드.Nodes.Item(no).Clone
+                    copy_Item.Name = 붙이기그룹이름_루틴(copy_Item.Name)
+                    copy_Item.Text = copy_Item.Name
                     V_루트노드.Nodes.Add(copy_Item)
                 Catch ex As Exception
 
                 End Try
             Next
         ElseIf (붙이기위치 = 1) Then
-            V_루트노드.Nodes.Add(L_클립보드.Clone)
+            Dim 그룹노드 As L_TREENode = L_클립보드.Clone
+            그룹노드.Name = 붙이기그룹이름_루틴(그룹노드.Name)
+            그룹노드.Text = 그룹노드.Name
+            V_루트노드.Nodes.Add(그룹노드)
         ElseIf V_선택노드.Level = 2 Then
             V_선택노드.Parent.Nodes.Add(L_클립보드.Clone)
         Else
             V_선택노드.Nodes.Add(L_클립보드.Clone)
         End If
+        트리_인덱스_계산루틴()
+        아이템목록_보내기(1)
         If 내부외부상황 = 0 Then
             C_스크립_메인_폼.스크립편집중 = True
         End If
     End Sub
+
+    Private Function 붙이기그룹이름_루틴(ByVal 이름 As String) As String
+        Dim 중복카운트 As Integer
+        Dim 번호 As Integer = 0
+        Dim 새이름 As String = 이름
+        Do
+            중복카운트 = 0
+            트리이름으로검색_루틴(1, V_루트노드, 새이름, 중복카운트)
+            If Not 중복카운트 > 0 Then Return 새이름
+            번호 += 1
+            새이름 = 이름 & "0" & 번호
+        Loop
+    End Function
 
 
     Sub S스크립_선택붙이기_버튼_루틴()
@@ -332,7 +352,7 @@ Partial Public Class 스크립_이미지박스_폼
             If 좌표 > 색상조절_바3.Left - 4 Then 좌표 = 색상조절_바3.Left - 4
             ' Ctrl snaps the middle bar to 51 px. 51 × 2.5 = 127.5 truncates to 127, which is why
             ' 51 is shown as 128 below.
-            If My.Computer.Keyboard.CtrlKeyDown = True Then 좌표 = 51
+            If My.Computer.Keyboard.CtrlKeyDown = True Then 좌표 = Math.Max(51, 색상조절_바1.Left + 4)
             색상조절_바2.Left = 좌표
             바영역(1).X = 좌표
             색상조절_라벨2.Text = Int(좌표 * 2.5)
