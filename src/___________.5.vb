@@ -46,7 +46,7 @@ Partial Public Class 스크립_이미지박스_폼
     Private Sub S_배열_이미지_색상교체0_라벨_MouseHover(sender As Object, e As EventArgs) Handles S_배열_이미지_색상모드0_라벨.MouseHover, S_배열_이미지_색상모드1_라벨.MouseHover, S_배열_이미지_색상모드2_라벨.MouseHover, S_배열_이미지_색상모드3_라벨.MouseHover, S_배열_이미지_색상모드4_라벨.MouseHover, S_배열_이미지_색상모드5_라벨.MouseHover, S_배열_이미지_색상교체0_라벨.MouseHover, S_배열_이미지_색상교체1_라벨.MouseHover, S_배열_이미지_색상교체2_라벨.MouseHover, S_배열_이미지_색상모드6_라벨.MouseEnter
         툴팁.InitialDelay = 0
     End Sub
-    Private Sub S_배열_이미지_색상교체0_라벨_MouseLeave(sender As Object, e As EventArgs) Handles S_배열_이미지_색상모드0_라벨.MouseLeave, S_배열_이미지_색상모드1_라벨.MouseLeave, S_배열_이미지_색상모드2_라벨.MouseLeave, S_배열_이미지_색상모드3_라벨.MouseLeave, S_배열_이미지_색상모드4_라벨.MouseLeave, S_배열_이미지_색상모드5_라벨.MouseLeave, S_배열_이미지_색상교체0_라벨.MouseLeave, S_배열_이미지_색상교체1_라벨.MouseLeave, S_배열_이미지_색상교체2_라벨.MouseLeave, S_배열_이미지_색상모드6_라벨.MouseEnter
+    Private Sub S_배열_이미지_색상교체0_라벨_MouseLeave(sender As Object, e As EventArgs) Handles S_배열_이미지_색상모드0_라벨.MouseLeave, S_배열_이미지_색상모드1_라벨.MouseLeave, S_배열_이미지_색상모드2_라벨.MouseLeave, S_배열_이미지_색상모드3_라벨.MouseLeave, S_배열_이미지_색상모드4_라벨.MouseLeave, S_배열_이미지_색상모드5_라벨.MouseLeave, S_배열_이미지_색상교체0_라벨.MouseLeave, S_배열_이미지_색상교체1_라벨.MouseLeave, S_배열_이미지_색상교체2_라벨.MouseLeave, S_배열_이미지_색상모드6_라벨.MouseLeave
         툴팁.InitialDelay = 500
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class 스크립_이미지박스_폼
                 End If
 
             Catch ex As Exception
-                Return 리턴값 = -100
+                리턴값 = -100
 
             End Try
         End If
