@@ -121,7 +121,9 @@ Public Class 스크립_이미지필터_폼
 
         If 비트맵.Width <> 0 Then
             Try
+                Dim 이전비트맵 As Bitmap = 필터비트맵
                 필터비트맵 = 비트맵.Clone
+                If 이전비트맵 IsNot Nothing AndAlso 이전비트맵 IsNot 필터비트맵 Then 이전비트맵.Dispose()
             Catch ex As Exception
 
             End Try
@@ -151,9 +153,9 @@ Public Class 스크립_이미지필터_폼
             End Try
 
             ' \ rounds to the nearest whole number: a 383px panel over a 100px bitmap gives 3.83,
-            ' which becomes 4. A bitmap at least twice the panel width gives 0.
+            ' which becomes 4. A bitmap at least twice the panel width gives 0, which is raised to 1.
             Try
-                기본스케일 = (필터_미리보기_패널.Width / 필터비트맵.Width) \ 1
+                기본스케일 = Math.Max(1, (필터_미리보기_패널.Width / 필터비트맵.Width) \ 1)
                 ' Steps back about a fifth from the fit scale. With scale 4, 4 - 0.8 = 3.2 rounds
                 ' to 3.
                 Call 미리보기_크기조절(-기본스케일 / 5)
@@ -478,7 +480,7 @@ Public Class 스크립_이미지필터_폼
                     For X = 0 To 필터비트맵.Width - 1
                         For Y = 0 To 필터비트맵.Height - 1
                             Try
-                                Dim 리전 As New SolidBrush(Color.Transparent)
+                                Using 리전 As New SolidBrush(Color.Transparent)
 
                                 If 필터배열(X, Y) = 1 Then
                                     If 기본모드 = 0 Then
@@ -489,6 +491,7 @@ Public Class 스크립_이미지필터_폼
                                     End If
                                 End If
                                 e.Graphics.FillRectangle(리전, X, Y, 1, 1)
+                                End Using
                             Catch ex As Exception
                             End Try
                         Next
@@ -539,6 +542,8 @@ Public Class 스크립_이미지필터_폼
 
         Loop Until X2 > 297
 
+        임시브러쉬.Dispose()
+        임시브러쉬2.Dispose()
     End Sub
 
     Private Sub 필터_미리보기_패널_Paint(sender As Object, e As PaintEventArgs)
