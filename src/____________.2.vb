@@ -192,7 +192,7 @@ Public Class 스크립_좌표변수박스_폼
 
     ''' <summary>
     ''' Compares trimmed names among the siblings of 임시노드, skipping its own index; True means the
-    ''' name is free. When 내부외부상황 is not 0, no check runs and the Boolean default False is returned.
+    ''' name is free. When 내부외부상황 is not 0, no check runs and True is returned.
     ''' </summary>
     Private Function 트리항목중복검색_루틴(ByVal 임시노드 As L_TREENode, ByVal 이름 As String) As Boolean
 
@@ -215,6 +215,8 @@ Public Class 스크립_좌표변수박스_폼
             Return True
 
         End If
+
+        Return True
 
     End Function
 
@@ -423,8 +425,12 @@ Public Class 스크립_좌표변수박스_폼
                 S_배열_좌표_이름_라벨.Text = V_루트노드.Name & "0" & V_카운터
             Else
                 ' Items are named after the parent plus the sibling count plus one. Example: group
-                ' "G" with three items gives "G04". This name goes through no search loop.
-                S_배열_좌표_이름_라벨.Text = V_선택노드.Parent.Name & "0" & V_선택노드.Parent.Nodes.Count + 1
+                ' "G" with three items gives "G04". The number counts up while a sibling has the name.
+                Dim 항목번호 As Integer = V_선택노드.Parent.Nodes.Count + 1
+                Do While V_선택노드.Parent.Nodes.ContainsKey(V_선택노드.Parent.Name & "0" & 항목번호)
+                    항목번호 += 1
+                Loop
+                S_배열_좌표_이름_라벨.Text = V_선택노드.Parent.Name & "0" & 항목번호
             End If
 
 
@@ -622,6 +628,7 @@ Public Class 스크립_좌표변수박스_폼
 
     Private Sub S배열_리스트_아래_버튼_Click(sender As Object, e As EventArgs) Handles S_배열_좌표_아래_버튼.Click
 
+        If V_선택노드.Parent Is Nothing Then Exit Sub
         If Not V_선택노드.Index = V_선택노드.Parent.Nodes.Count - 1 Then
 
             Dim 복사노드 As L_TREENode = V_선택노드.Clone
@@ -815,7 +822,7 @@ Public Class 스크립_좌표변수박스_폼
 
         ' Selecting the script root turns a drop on this panel into a drop at root level.
         Try
-            변수리스트_트리.SelectedNode = C_스크립.좌표변수
+            변수리스트_트리.SelectedNode = V_루트노드
         Catch ex As Exception
 
         End Try
@@ -981,6 +988,8 @@ Public Class 스크립_좌표변수박스_폼
                     P노드 = L_클립보드.Nodes(i).Clone()
 
 
+                    P노드.Name = 붙이기그룹이름_루틴(P노드.Name)
+                    P노드.Text = P노드.Name
                     V_루트노드.Nodes.Add(P노드)
                 Catch ex As Exception
                 End Try
@@ -989,7 +998,10 @@ Public Class 스크립_좌표변수박스_폼
 
         ElseIf XY상황 = 1 Then
 
-            V_루트노드.Nodes.Add(L_클립보드.Clone)
+            Dim P그룹노드 As L_TREENode = L_클립보드.Clone
+            P그룹노드.Name = 붙이기그룹이름_루틴(P그룹노드.Name)
+            P그룹노드.Text = P그룹노드.Name
+            V_루트노드.Nodes.Add(P그룹노드)
 
         Else
 
@@ -1004,12 +1016,28 @@ Public Class 스크립_좌표변수박스_폼
 
         End If
 
+        트리_인덱스_계산루틴()
+        아이템목록_보내기(1)
+
 
         If 내부외부상황 = 0 Then
             C_스크립_메인_폼.스크립편집중 = 1
         End If
 
     End Sub
+
+    Private Function 붙이기그룹이름_루틴(ByVal 이름 As String) As String
+        Dim 중복카운트 As Integer
+        Dim 번호 As Integer = 0
+        Dim 새이름 As String = 이름
+        Do
+            중복카운트 = 0
+            트리이름으로검색_루틴(1, V_루트노드, 새이름, 중복카운트)
+            If Not 중복카운트 > 0 Then Return 새이름
+            번호 += 1
+            새이름 = 이름 & "0" & 번호
+        Loop
+    End Function
 
     ''' <summary>
     ''' Only fills the editor fields and the preview; the selected node changes only when 적용 is

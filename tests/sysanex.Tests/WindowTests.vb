@@ -119,7 +119,7 @@ Public Class WindowTests
                   호출(트리, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.Control Or Keys.V))
                   Assert.Equal({"10", "20", "7"}, {박스.S_배열_좌표_X1_라벨.Text, 박스.S_배열_좌표_Y1_라벨.Text, 박스.S_배열_좌표_값_라벨.Text})
                   호출(트리, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.Control Or Keys.Shift Or Keys.V))
-                  Assert.Equal("B(B01),그룹1,B(B01)", 이름들())
+                  Assert.Equal("B(B01),그룹1,B01(B01)", 이름들())
                   루트.Nodes(2).Remove()
                   GetType(스크립_좌표변수박스_폼).GetField("드래그원본노드", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(박스, 루트.Nodes(0).Nodes(0))
                   호출(박스.트리드래그_패널, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move))
