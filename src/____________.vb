@@ -76,4 +76,16 @@ Public Class 스크립_외부가져오기_폼
 
     End Sub
 
+    ''' <summary>
+    ''' The space key toggles Checked before KeyUp is raised, and MouseClick is not raised then.
+    ''' </summary>
+    Private Sub 스크립트폭_조절타입_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 스크립트폭_조절타입.KeyUp
+
+        If e.KeyCode = Keys.Space Then
+            C_스크립_외부_폼.셋_노드타입(스크립트폭_조절타입.Checked)
+            C_스크립_외부_폼.Focus()
+        End If
+
+    End Sub
+
 End Class
