@@ -35,6 +35,7 @@ Partial Public Class 스크립_이미지박스_폼
             Next
             Return True
         End If
+        Return True
     End Function
 
     ''' <summary>
@@ -422,6 +423,7 @@ Partial Public Class 스크립_이미지박스_폼
     End Sub
 
     Private Sub S배열_리스트_아래_버튼_Click(sender As Object, e As EventArgs) Handles S_배열_이미지_아래_버튼.Click
+        If V_선택노드.Parent Is Nothing Then Exit Sub
         If V_선택노드.Index = V_선택노드.Parent.Nodes.Count - 1 Then Exit Sub
         If V_선택노드.Name = "이벤트그룹" Or V_선택노드.Name = "앱체크영역" Then Exit Sub
         Dim 임시 As L_TREENode
@@ -526,7 +528,7 @@ Partial Public Class 스크립_이미지박스_폼
     End Sub
 
     Private Sub S_배열_이미지_스포이드2_버튼_Click(sender As Object, e As EventArgs) Handles S_배열_이미지_스포이드2_버튼.Click
-        S_배열_이미지_기준좌표2_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
+        S_배열_이미지_기준좌표_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
         S_배열_이미지_X1_라벨.Text = C_스크립_프리뷰_폼.마우스클릭좌표.X
         S_배열_이미지_Y1_라벨.Text = C_스크립_프리뷰_폼.마우스클릭좌표.Y
         S_배열_이미지_적용_버튼.Focus()
@@ -542,7 +544,7 @@ Partial Public Class 스크립_이미지박스_폼
             Exit Sub
         End If
 
-        S_배열_이미지_기준좌표_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
+        S_배열_이미지_기준좌표2_옵션.선택기준 = C_스크립_프리뷰_폼.미리보기_기준_옵션.선택기준
         ' A zero-size selection becomes a 2×2 box around the click, e.g. (100,50) gives X 99, Y
         ' 49, W 2, H 2. The preview form's own value is changed, so a repeat call does not shift
         ' it again.
