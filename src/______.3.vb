@@ -12,13 +12,17 @@ Public Class 기본메인_폼
 
     Private Sub 오토몬스터_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' Yes saves and then goes on to the exit prompt, No drops the edits, and Cancel stops the
-        ' close before the exit prompt appears.
+        ' Yes saves and goes on to the exit prompt only if the save succeeded, No drops the edits,
+        ' and Cancel stops the close before the exit prompt appears.
         If C_스크립_메인_폼.스크립편집중 = True Then
 
             Dim Msgidx As MsgBoxResult = MsgBox("수정된 데이터가 있습니다. 저장하시겠습니까?", MsgBoxStyle.YesNoCancel)
             If Msgidx = MsgBoxResult.Yes Then
                 C_스크립_메인_폼.S스크립_저장하기_버튼_루틴()
+                If C_스크립_메인_폼.스크립편집중 = True Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             ElseIf Msgidx = MsgBoxResult.Cancel Then
                 e.Cancel = True
                 Exit Sub
