@@ -353,11 +353,11 @@ Partial Public Class 스크립_이미지박스_폼
             Call C_스크립_미니뷰_폼.Show()
             C_스크립_미니뷰_폼.Left = C_스크립_이미지박스_폼.Left + 좌표서브_패널.Left + S_배열_이미지_스포이드4_버튼.Left
             C_스크립_미니뷰_폼.Top = C_스크립_이미지박스_폼.Top + 좌표서브_패널.Top + 43
-            If C_스크립.스크립스타일 = 0 Then
+            If C_스크립.스크립스타일 = 스크립트_옵션.보통 Then
                 If C_스크립_미니뷰_폼.Width < 300 Then C_스크립_미니뷰_폼.Width = 300
             End If
 
-            If C_스크립.스크립스타일 = 1 Then
+            If C_스크립.스크립스타일 = 스크립트_옵션.실속 Then
                 If C_스크립_미니뷰_폼.Height < 300 Then C_스크립_미니뷰_폼.Width = 200
             End If
             ' 20 selects this eyedropper, and 21 is used by 스포이드5.
@@ -371,11 +371,11 @@ Partial Public Class 스크립_이미지박스_폼
             Call C_스크립_미니뷰_폼.Show()
             C_스크립_미니뷰_폼.Left = C_스크립_이미지박스_폼.Left + 좌표서브_패널.Left + S_배열_이미지_스포이드5_버튼.Left
             C_스크립_미니뷰_폼.Top = C_스크립_이미지박스_폼.Top + 좌표서브_패널.Top + 43
-            If C_스크립.스크립스타일 = 0 Then
+            If C_스크립.스크립스타일 = 스크립트_옵션.보통 Then
                 If C_스크립_미니뷰_폼.Width < 300 Then C_스크립_미니뷰_폼.Width = 300
             End If
 
-            If C_스크립.스크립스타일 = 1 Then
+            If C_스크립.스크립스타일 = 스크립트_옵션.실속 Then
                 If C_스크립_미니뷰_폼.Height < 300 Then C_스크립_미니뷰_폼.Width = 200
             End If
             C_스크립_미니뷰_폼.셋_뉴폼_로드(21, V_선택노드.XYXY, New Rectangle(-1, -1, 0, 0))

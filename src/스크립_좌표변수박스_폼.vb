@@ -1162,9 +1162,9 @@ Public Class 스크립_좌표변수박스_폼
             C_스크립_미니뷰_폼.Left = C_스크립_좌표변수박스_폼.Left + 좌표서브_패널.Left + S_배열_좌표_스포이드3_버튼.Left
             C_스크립_미니뷰_폼.Top = C_스크립_좌표변수박스_폼.Top + 좌표서브_패널.Top + 28
 
-            If C_스크립.스크립스타일 = 0 Then
+            If C_스크립.스크립스타일 = 스크립트_옵션.보통 Then
                 If C_스크립_미니뷰_폼.Width < 300 Then C_스크립_미니뷰_폼.Width = 300
-            ElseIf C_스크립.스크립스타일 = 1 Then
+            ElseIf C_스크립.스크립스타일 = 스크립트_옵션.실속 Then
                 If C_스크립_미니뷰_폼.Height < 300 Then C_스크립_미니뷰_폼.Width = 200
             End If
 

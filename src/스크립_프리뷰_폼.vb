@@ -976,7 +976,7 @@ Public Class 스크립_프리뷰_폼
         Try
             ' Style 0 tests the width and other styles test the height. Over 1200 gives 30% of the
             ' script width, otherwise 60%, plus 1. Width 1280 in style 0 gives 385.
-            If 스크립_클래스_모듈.C_스크립.스크립스타일 = 0 Then
+            If 스크립_클래스_모듈.C_스크립.스크립스타일 = 스크립트_옵션.보통 Then
                 If 스크립_클래스_모듈.C_스크립.스크립해상도.X > 1200 Then
                     C_스크립_프리뷰_폼.Width = 스크립_클래스_모듈.C_스크립.스크립해상도.X * 0.3 + 1
                 Else
