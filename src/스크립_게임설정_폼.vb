@@ -26,7 +26,7 @@ Public Class 스크립_게임설정_폼
         ' 구분 0 loads the style and ratio from the script. Any other value resets them to 가로형 and
         ' 늘이기.
         If 구분 = 0 Then
-            If C_스크립.스크립스타일 = 0 Then S스크립_스타일1_옵션.Checked = True Else S스크립_스타일2_옵션.Checked = True
+            If C_스크립.스크립스타일 = 스크립트_옵션.보통 Then S스크립_스타일1_옵션.Checked = True Else S스크립_스타일2_옵션.Checked = True
             If C_스크립.스크립비율 = 0 Then S스크립_배율1_옵션.Checked = True Else S스크립_배율2_옵션.Checked = True
         Else
             S스크립_스타일1_옵션.Checked = True
@@ -255,10 +255,8 @@ Public Class 스크립_게임설정_폼
                         ' Every image is stretched into a fixed 600×400 bitmap, whatever its aspect. Any
                         ' failure is swallowed and leaves the previous background.
                         Dim 새비트맵 As New Bitmap(600, 400)
-                        Using 복사본 As System.Drawing.Image = CType(IMG.Clone, System.Drawing.Image)
-                            Using G As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(새비트맵)
-                                G.DrawImage(복사본, New Rectangle(0, 0, 600, 400), New Rectangle(0, 0, IMG.Width, IMG.Height), Drawing.GraphicsUnit.Pixel)
-                            End Using
+                        Using G As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(새비트맵)
+                            G.DrawImage(IMG, New Rectangle(0, 0, 600, 400), New Rectangle(0, 0, IMG.Width, IMG.Height), Drawing.GraphicsUnit.Pixel)
                         End Using
                         C_스크립.게임비트맵 = 새비트맵
                         게임화면_이미지_패널.Image = C_스크립.게임비트맵
