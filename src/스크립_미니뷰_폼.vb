@@ -162,7 +162,7 @@ Public Class 스크립_미니뷰_폼
         Me.Visible = False
     End Sub
 
-    Private Sub 스크립_프리뷰_폼_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub 스크립_미니뷰_폼_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is always cancelled so this one instance can be reused. Hide it with Visible =
         ' False instead.
         e.Cancel = True
@@ -174,7 +174,7 @@ Public Class 스크립_미니뷰_폼
 
     End Sub
 
-    Private Sub 프리뷰_폼_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub 미니뷰_폼_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If 눌림 = 0 Then '마우스에 의한 이벤트가 없으면 마우스 포인터의 모양을 바꿉니다.
             ' The form has no border, so resizing is done by hand: an 8-pixel grip on the right
             ' and bottom edges. The top 28 pixels are left out of the right-edge grip.
@@ -211,7 +211,7 @@ Public Class 스크립_미니뷰_폼
         End If
     End Sub
 
-    Private Sub 프리뷰_폼_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub 미니뷰_폼_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
 
         눌림 = 0
         Me.Cursor = Cursors.Arrow
@@ -220,7 +220,7 @@ Public Class 스크립_미니뷰_폼
 
     End Sub
 
-    Private Sub 프리뷰_폼_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub 미니뷰_폼_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         '마우스 클릭시 커서의 위치에 따른 이벤트를 지정합니다.
         If Me.Width - e.X < 8 And Me.Height - e.Y < 8 Then
             눌림 = 2

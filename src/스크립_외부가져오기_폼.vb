@@ -3,7 +3,7 @@ Public Class 스크립_외부가져오기_폼
     ''' <summary>
     ''' Hiding instead of closing keeps this instance and its panels for the next Show.
     ''' </summary>
-    Private Sub 제어판_폼_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub 스크립_외부가져오기_폼_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         '창을 닫으면 파괴되는 것을 방지하기 위해
         e.Cancel = True
 
