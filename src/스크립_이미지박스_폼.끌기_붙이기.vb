@@ -92,8 +92,6 @@ Partial Public Class 스크립_이미지박스_폼
     Private Sub 트리드래그_패널_DragDrop(sender As Object, e As DragEventArgs) Handles 트리드래그_패널.DragDrop
         Dim imsItem As New L_TREENode
         imsItem = 드래그원본노드
-        Dim copyItem As L_TREENode
-        copyItem = 스크립_클래스_모듈.C_스크립.이미지변수
         ' A drop on the panel always targets this tree's root, whatever lies under the cursor.
         Try : 이미지리스트_트리.SelectedNode = V_루트노드 : Catch ex As Exception : End Try
         ' Drop rules: never onto itself, never onto a level-2 node, and a node with children may
