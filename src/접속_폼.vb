@@ -137,11 +137,7 @@ Public Class 접속_폼
     End Sub
     Private Sub 기본폰포트_버튼_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles 기본폰포트_버튼.MouseClick
         ' The port button starts its job at once, with no confirmation panel.
-        While Me.접속용_백그라운드.IsBusy = True
-            기본모듈.Delay2_밀리초(100)
-        End While
-        ADB접속번호 = 2
-        접속용_백그라운드_스타트_루틴()
+        접속용_백그라운드_스타트_루틴(2)
     End Sub
 
     Private Sub 와이파이주소_라벨_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles 와이파이주소_라벨.KeyUp
@@ -237,33 +233,26 @@ Public Class 접속_폼
     ''' nothing.
     ''' </summary>
     Private Sub 메세지_처리_루틴()
-        While Me.접속용_백그라운드.IsBusy = True
-            기본모듈.Delay2_밀리초(100)
-        End While
         If Me.메세지_패널.Tag = 1 Then
             My.Application.DoEvents()
-            ADB접속번호 = 1
-            접속용_백그라운드_스타트_루틴()
+            접속용_백그라운드_스타트_루틴(1)
             Exit Sub
         End If
         If Me.메세지_패널.Tag = 2 Then
             My.Application.DoEvents()
-            ADB접속번호 = 3
-            접속용_백그라운드_스타트_루틴()
+            접속용_백그라운드_스타트_루틴(3)
             Exit Sub
         End If
         If Me.메세지_패널.Tag = 3 Then
             My.Application.DoEvents()
-            ADB접속번호 = 4
-            접속용_백그라운드_스타트_루틴()
+            접속용_백그라운드_스타트_루틴(4)
             Exit Sub
         End If
 
     End Sub
     Private Sub 백그라운드_시작시연결_루틴()
         Me.상황_라벨.Text = ""
-        ADB접속번호 = 1
-        접속용_백그라운드_스타트_루틴()
+        접속용_백그라운드_스타트_루틴(1)
     End Sub
     Private Sub 백그라운드_기본폰연결_루틴()
         Me.상황_라벨.Text = ""
@@ -286,12 +275,14 @@ Public Class 접속_폼
 
     ''' <summary>
     ''' RunWorkerAsync throws while the worker is busy, so this waits in 100 ms steps for the
-    ''' previous job to finish.
+    ''' previous job to finish, and only then sets the job number, which that job still reads and
+    ''' writes.
     ''' </summary>
-    Public Sub 접속용_백그라운드_스타트_루틴()
+    Public Sub 접속용_백그라운드_스타트_루틴(ByVal 접속번호 As Integer)
         While Me.접속용_백그라운드.IsBusy = True
             기본모듈.Delay2_밀리초(100)
         End While
+        ADB접속번호 = 접속번호
         Me.접속용_백그라운드.RunWorkerAsync()
     End Sub
 
@@ -513,8 +504,7 @@ Public Class 접속_폼
                     기본모듈.Delay2_밀리초(100)
                 End While
                 Me.ADB콘솔명령문 = Me.콘솔창_명령문_텍스트박스.Text
-                ADB접속번호 = 5
-                접속용_백그라운드_스타트_루틴()
+                접속용_백그라운드_스타트_루틴(5)
             End If
         End If
 
