@@ -207,14 +207,8 @@ Partial Public Class 스크립_메인_폼
             If 노드.Nodes.Count > 0 Then
                 For i As Integer = 0 To 노드.Nodes.Count - 1
                     마우스무브_노드_가져오기 = 마우스무브_노드_가져오기(x, Y, 노드.Nodes(i))
-                    If 노드.V위치.Y - 스크롤바_수직_컨트롤.Value > -50 And 노드.V위치.Y - 스크롤바_수직_컨트롤.Value < Me.Height + 50 Then
-                        If 마우스무브_노드_가져오기 = True Then
-                            Return True
-                        End If
-                    Else
-                        If 마우스무브_노드_가져오기 = True Then
-                            Return True
-                        End If
+                    If 마우스무브_노드_가져오기 = True Then
+                        Return True
                     End If
                 Next i
             End If
