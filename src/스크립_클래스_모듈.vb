@@ -1657,7 +1657,7 @@ Module 스크립_클래스_모듈
             For j = 0 To 사본.Height - 1
                 R = R + 비트단위변수(i, j, 2)
                 G = G + 비트단위변수(i, j, 1)
-                B = B + 비트단위변수(i, j, 1)
+                B = B + 비트단위변수(i, j, 0)
             Next
         Next
         R = R \ (사본.Width * 사본.Height)
@@ -1686,7 +1686,7 @@ Module 스크립_클래스_모듈
         If 노드.EFF_5 <> 0 Then
             이미지2변수_교체_루틴(비트단위변수, 1, 1, 노드.EFF_5 + 10)
         End If
-        Return Color.FromArgb(비트단위변수(0, 0, 2), 비트단위변수(0, 0, 1), 비트단위변수(0, 0, 1))
+        Return Color.FromArgb(비트단위변수(0, 0, 2), 비트단위변수(0, 0, 1), 비트단위변수(0, 0, 0))
     End Function
     ''' <summary>
     ''' Matches 원본 inside 배경 with AForge at threshold 인식률, from 0 to 1. Mode 0 keeps only the first
