@@ -27,7 +27,7 @@ Module 스크립_클래스_모듈
     ''' those of that moment. The hour is padded to two digits, so 7 becomes "07".
     ''' </summary>
     Public C_로그파일명 As String = C_실행경로 & "\LOG\" & C_스크립.게임이니셜 & "_" & C_선택셋팅파일명 & "_" & Date.Now.ToShortDateString & "_" & Right("0" & CStr(Date.Now.Hour), 2) & ".TXT"
-    Public C_로그스샷명 As String = C_실행경로 & "\SCREEN\" & C_스크립.게임이니셜 & "_" & C_선택셋팅파일명 & "_" & Date.Now.ToShortDateString & "_" & Date.Now.ToShortTimeString & ".PNG"
+    Public C_로그스샷명 As String = C_실행경로 & "\SCREEN\" & C_스크립.게임이니셜 & "_" & C_선택셋팅파일명 & "_" & Date.Now.ToShortDateString & "_" & Date.Now.ToShortTimeString.Replace(":", "") & ".PNG"
     Public 이전선택노드 As String
     Public 이전스크립트리 As New 트리뷰_모듈.C_TREENode
     Public C_추가인식률 As Integer = 0

@@ -121,6 +121,8 @@ Public Class DeviceStepTests
                   단계(시작서브(), "스크린캡처", "", "", "일반")
                   입력들()
                   Assert.StartsWith(C_실행경로 & "\SCREEN\", C_로그스샷명)
+                  ' A name that Windows can hold: no ':' from the time of day.
+                  Assert.DoesNotContain(":", C_로그스샷명.Substring(C_로그스샷명.LastIndexOf("\")))
                   Using 그림 = Image.FromStream(New MemoryStream(File.ReadAllBytes(C_로그스샷명)))
                       Assert.Equal(ImageFormat.Png, 그림.RawFormat)
                       Assert.Equal(New Size(C_ADB.해상도), 그림.Size)
