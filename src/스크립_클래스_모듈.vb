@@ -1320,6 +1320,8 @@ Module 스크립_클래스_모듈
                     ' for all of them instead of one area per child.
                     If 노드.Nodes.Count > 3 Then 일괄검색 = 1
                 End If
+                ' Mode 2 (고정) always looks for each child at its place in one capture.
+                If 서치방식 = 2 Then 일괄검색 = 1
                 If 서치방식 = 1 Then
                     영역 = 스크립_영역_지정_루틴(노드, 서치방식, 그룹범위, 임시좌표노드, 0)
                     If 영역.X = -1 And 영역.Y = -1 Then Return 영역

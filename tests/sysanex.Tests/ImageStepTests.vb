@@ -101,6 +101,33 @@ Public Class ImageStepTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' 고정 over all images: one capture of the group's area, each image looked for at its own place
+    ''' (script coordinates from the area's origin at 0, 0); 스샷 분기 takes the found image's child.
+    ''' </summary>
+    <Fact>
+    Public Sub 고정_스샷_분기는_한_번_찍은_화면에서_그림마다_제자리를_본다()
+        Dim 폼 = UI.메인()
+        Dim 가 = 잡음(64, 48)
+        Dim 나 = 잡음(48, 64)
+        UI.실행(Sub()
+                  RunnerTests.새스크립트({"가", "나", "없음"})
+                  Dim 그룹 = 그림항목(C_스크립.이미지변수, "칸", 가, Rectangle.Empty)
+                  그룹.XYXY = New Rectangle(0, 0, 400, 300)
+                  그림항목(그룹, "가칸", 가, New Rectangle(100, 100, 64, 48))
+                  그림항목(그룹, "나칸", 나, New Rectangle(300, 200, 48, 64))
+                  Dim 분기 = RunnerTests.단계(RunnerTests.서브("시작서브"), "분기", "스샷", "칸", "", "스샷 분기")
+                  분기.ETC1 = "32"
+                  For Each 이름 In {"가", "나", "없음"}
+                      RunnerTests.단계(분기, 이름 & "셈", "카운터", 이름, "", "카운트")
+                  Next
+                  불러오기(폼)
+                  화면((가, New Point(200, 40)), (나, New Point(300, 200)))
+                  C_스크립_메인_폼.스크립_테스트_버튼_루틴()
+                  Assert.Equal({"", "1", ""}, {RunnerTests.값("가"), RunnerTests.값("나"), RunnerTests.값("없음")})
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub 문자인식은_화면의_숫자를_그룹에_읽어_넣고_판단이_그_값으로_가른다()
         Dim 폼 = UI.메인()
